@@ -1191,6 +1191,63 @@ namespace AxPCCAXLib
         }
         
         /// <summary>
+        /// Off Windows AxHost hosts no ActiveX and throws NotSupportedException here. The class
+        /// that carries the control's CLSID, among the assemblies in the program's folder, then
+        /// becomes ocx, its events are joined to eventMulticaster as CreateSink joins them through
+        /// the connection point, and the control needs no window of its own.
+        /// </summary>
+        protected override void CreateHandle()
+        {
+            try
+            {
+                base.CreateHandle();
+            }
+            catch (System.NotSupportedException)
+            {
+                if ((this.ocx == null))
+                {
+                    this.ocx = ((PCCAXLib._DPCCAx)(System.Activator.CreateInstance(FindControlClass())));
+                    this.eventMulticaster = new AxPCCAxEventMulticaster(this);
+                    PCCAXLib._DPCCAxEvents_Event events = ((PCCAXLib._DPCCAxEvents_Event)(this.ocx));
+                    events.pcxCommEvent += this.eventMulticaster.pcxCommEvent;
+                    events.pcxReceiveResponseEvent += this.eventMulticaster.pcxReceiveResponseEvent;
+                    events.pcxReceiveBinaryReportEvent += this.eventMulticaster.pcxReceiveBinaryReportEvent;
+                    events.pcxReceiveDataBCCEvent += this.eventMulticaster.pcxReceiveDataBCCEvent;
+                    events.pcxReceiveDataHFEvent += this.eventMulticaster.pcxReceiveDataHFEvent;
+                }
+            }
+        }
+        
+        private static System.Type FindControlClass()
+        {
+            System.Guid clsid = new System.Guid("8cd60d34-3e71-4cfc-a0d3-25f50b48073f");
+            string interop = typeof(PCCAXLib._DPCCAx).Assembly.GetName().Name;
+            foreach (string file in System.IO.Directory.GetFiles(System.AppDomain.CurrentDomain.BaseDirectory, "*.dll"))
+            {
+                System.Reflection.Assembly assembly;
+                try
+                {
+                    assembly = System.Reflection.Assembly.LoadFrom(file);
+                }
+                catch (System.BadImageFormatException)
+                {
+                    continue;
+                }
+                if (System.Array.Exists(assembly.GetReferencedAssemblies(), name => name.Name == interop))
+                {
+                    foreach (System.Type type in assembly.GetExportedTypes())
+                    {
+                        if (type.IsClass && !type.IsImport && type.GUID == clsid)
+                        {
+                            return type;
+                        }
+                    }
+                }
+            }
+            throw new System.NotSupportedException();
+        }
+        
+        /// <summary>
         /// Called by AxHost once the control exists, to connect this wrapper to the control's
         /// outgoing event interface. It must run after AttachInterfaces has set ocx, because the
         /// connection point is looked up on ocx. If either step here throws, the exception is

@@ -10,8 +10,6 @@ namespace PCCAXLib
     public delegate void _DPCCAxEvents_pcxReceiveDataBCCEventEventHandler(int lResponse);
     [global::System.Runtime.InteropServices.ComVisibleAttribute(false)]
     public delegate void _DPCCAxEvents_pcxReceiveDataHFEventEventHandler(int lResponse);
-    [global::System.Runtime.InteropServices.ComVisibleAttribute(false)]
-    public delegate void _DPCCAxEvents_pcxReceiveResponseEventEventHandler(int lResponse);
     /// <summary>
     /// The class stands in for the ActiveX control, so the GUID must stay the control's class id or
     /// creating the object fails. Each of its methods must keep the same DispId as the matching
@@ -27,6 +25,85 @@ namespace PCCAXLib
         _DPCCAx,
         _DPCCAxEvents_Event
     {
+        [global::System.Runtime.InteropServices.DispIdAttribute(1)]
+        public virtual extern string GetPortNames { [global::System.Runtime.CompilerServices.MethodImplAttribute(global::System.Runtime.CompilerServices.MethodImplOptions.InternalCall)] get; [global::System.Runtime.CompilerServices.MethodImplAttribute(global::System.Runtime.CompilerServices.MethodImplOptions.InternalCall)] set; }
+        [global::System.Runtime.InteropServices.DispIdAttribute(2)]
+        public virtual extern int PortNo { [global::System.Runtime.CompilerServices.MethodImplAttribute(global::System.Runtime.CompilerServices.MethodImplOptions.InternalCall)] get; [global::System.Runtime.CompilerServices.MethodImplAttribute(global::System.Runtime.CompilerServices.MethodImplOptions.InternalCall)] set; }
+        [global::System.Runtime.InteropServices.DispIdAttribute(3)]
+        public virtual extern int BaudRate { [global::System.Runtime.CompilerServices.MethodImplAttribute(global::System.Runtime.CompilerServices.MethodImplOptions.InternalCall)] get; [global::System.Runtime.CompilerServices.MethodImplAttribute(global::System.Runtime.CompilerServices.MethodImplOptions.InternalCall)] set; }
+        [global::System.Runtime.InteropServices.DispIdAttribute(4)]
+        public virtual extern string DataBit { [global::System.Runtime.CompilerServices.MethodImplAttribute(global::System.Runtime.CompilerServices.MethodImplOptions.InternalCall)] get; [global::System.Runtime.CompilerServices.MethodImplAttribute(global::System.Runtime.CompilerServices.MethodImplOptions.InternalCall)] set; }
+        [global::System.Runtime.InteropServices.DispIdAttribute(5)]
+        public virtual extern string Parity { [global::System.Runtime.CompilerServices.MethodImplAttribute(global::System.Runtime.CompilerServices.MethodImplOptions.InternalCall)] get; [global::System.Runtime.CompilerServices.MethodImplAttribute(global::System.Runtime.CompilerServices.MethodImplOptions.InternalCall)] set; }
+        [global::System.Runtime.InteropServices.DispIdAttribute(6)]
+        public virtual extern bool DSRCheck { [global::System.Runtime.CompilerServices.MethodImplAttribute(global::System.Runtime.CompilerServices.MethodImplOptions.InternalCall)] get; [global::System.Runtime.CompilerServices.MethodImplAttribute(global::System.Runtime.CompilerServices.MethodImplOptions.InternalCall)] set; }
+        [global::System.Runtime.InteropServices.DispIdAttribute(7)]
+        public virtual extern bool CTSCheck { [global::System.Runtime.CompilerServices.MethodImplAttribute(global::System.Runtime.CompilerServices.MethodImplOptions.InternalCall)] get; [global::System.Runtime.CompilerServices.MethodImplAttribute(global::System.Runtime.CompilerServices.MethodImplOptions.InternalCall)] set; }
+        [global::System.Runtime.InteropServices.DispIdAttribute(8)]
+        public virtual extern int TXBufferSize { [global::System.Runtime.CompilerServices.MethodImplAttribute(global::System.Runtime.CompilerServices.MethodImplOptions.InternalCall)] get; [global::System.Runtime.CompilerServices.MethodImplAttribute(global::System.Runtime.CompilerServices.MethodImplOptions.InternalCall)] set; }
+        [global::System.Runtime.InteropServices.DispIdAttribute(9)]
+        public virtual extern int RXBufferSize { [global::System.Runtime.CompilerServices.MethodImplAttribute(global::System.Runtime.CompilerServices.MethodImplOptions.InternalCall)] get; [global::System.Runtime.CompilerServices.MethodImplAttribute(global::System.Runtime.CompilerServices.MethodImplOptions.InternalCall)] set; }
+        [global::System.Runtime.InteropServices.DispIdAttribute(10)]
+        public virtual extern int ACKTimer { [global::System.Runtime.CompilerServices.MethodImplAttribute(global::System.Runtime.CompilerServices.MethodImplOptions.InternalCall)] get; [global::System.Runtime.CompilerServices.MethodImplAttribute(global::System.Runtime.CompilerServices.MethodImplOptions.InternalCall)] set; }
+        [global::System.Runtime.InteropServices.DispIdAttribute(11)]
+        public virtual extern int ResponseTimer { [global::System.Runtime.CompilerServices.MethodImplAttribute(global::System.Runtime.CompilerServices.MethodImplOptions.InternalCall)] get; [global::System.Runtime.CompilerServices.MethodImplAttribute(global::System.Runtime.CompilerServices.MethodImplOptions.InternalCall)] set; }
+        [global::System.Runtime.InteropServices.DispIdAttribute(12)]
+        public virtual extern string GetCommStatus { [global::System.Runtime.CompilerServices.MethodImplAttribute(global::System.Runtime.CompilerServices.MethodImplOptions.InternalCall)] get; [global::System.Runtime.CompilerServices.MethodImplAttribute(global::System.Runtime.CompilerServices.MethodImplOptions.InternalCall)] set; }
+        [global::System.Runtime.InteropServices.DispIdAttribute(13)]
+        public virtual extern bool Claimed { [global::System.Runtime.CompilerServices.MethodImplAttribute(global::System.Runtime.CompilerServices.MethodImplOptions.InternalCall)] get; [global::System.Runtime.CompilerServices.MethodImplAttribute(global::System.Runtime.CompilerServices.MethodImplOptions.InternalCall)] set; }
+        [global::System.Runtime.InteropServices.DispIdAttribute(14)]
+        public virtual extern string Version { [global::System.Runtime.CompilerServices.MethodImplAttribute(global::System.Runtime.CompilerServices.MethodImplOptions.InternalCall)] get; [global::System.Runtime.CompilerServices.MethodImplAttribute(global::System.Runtime.CompilerServices.MethodImplOptions.InternalCall)] set; }
+        [global::System.Runtime.InteropServices.DispIdAttribute(15)]
+        public virtual extern int EventMask { [global::System.Runtime.CompilerServices.MethodImplAttribute(global::System.Runtime.CompilerServices.MethodImplOptions.InternalCall)] get; [global::System.Runtime.CompilerServices.MethodImplAttribute(global::System.Runtime.CompilerServices.MethodImplOptions.InternalCall)] set; }
+        [global::System.Runtime.InteropServices.DispIdAttribute(16)]
+        public virtual extern string SendData { [global::System.Runtime.CompilerServices.MethodImplAttribute(global::System.Runtime.CompilerServices.MethodImplOptions.InternalCall)] get; [global::System.Runtime.CompilerServices.MethodImplAttribute(global::System.Runtime.CompilerServices.MethodImplOptions.InternalCall)] set; }
+        [global::System.Runtime.InteropServices.DispIdAttribute(17)]
+        public virtual extern string ReceiveData { [global::System.Runtime.CompilerServices.MethodImplAttribute(global::System.Runtime.CompilerServices.MethodImplOptions.InternalCall)] get; [global::System.Runtime.CompilerServices.MethodImplAttribute(global::System.Runtime.CompilerServices.MethodImplOptions.InternalCall)] set; }
+        [global::System.Runtime.InteropServices.DispIdAttribute(18)]
+        public virtual extern int ReceiveDataLen { [global::System.Runtime.CompilerServices.MethodImplAttribute(global::System.Runtime.CompilerServices.MethodImplOptions.InternalCall)] get; [global::System.Runtime.CompilerServices.MethodImplAttribute(global::System.Runtime.CompilerServices.MethodImplOptions.InternalCall)] set; }
+        [global::System.Runtime.InteropServices.DispIdAttribute(19)]
+        public virtual extern string PollCmdComSts { [global::System.Runtime.CompilerServices.MethodImplAttribute(global::System.Runtime.CompilerServices.MethodImplOptions.InternalCall)] get; [global::System.Runtime.CompilerServices.MethodImplAttribute(global::System.Runtime.CompilerServices.MethodImplOptions.InternalCall)] set; }
+        [global::System.Runtime.InteropServices.DispIdAttribute(20)]
+        public virtual extern string PollCmdSen { [global::System.Runtime.CompilerServices.MethodImplAttribute(global::System.Runtime.CompilerServices.MethodImplOptions.InternalCall)] get; [global::System.Runtime.CompilerServices.MethodImplAttribute(global::System.Runtime.CompilerServices.MethodImplOptions.InternalCall)] set; }
+        [global::System.Runtime.InteropServices.DispIdAttribute(21)]
+        public virtual extern string PollCmdErr { [global::System.Runtime.CompilerServices.MethodImplAttribute(global::System.Runtime.CompilerServices.MethodImplOptions.InternalCall)] get; [global::System.Runtime.CompilerServices.MethodImplAttribute(global::System.Runtime.CompilerServices.MethodImplOptions.InternalCall)] set; }
+        [global::System.Runtime.InteropServices.DispIdAttribute(22)]
+        public virtual extern string PollCmdResData { [global::System.Runtime.CompilerServices.MethodImplAttribute(global::System.Runtime.CompilerServices.MethodImplOptions.InternalCall)] get; [global::System.Runtime.CompilerServices.MethodImplAttribute(global::System.Runtime.CompilerServices.MethodImplOptions.InternalCall)] set; }
+        [global::System.Runtime.InteropServices.DispIdAttribute(23)]
+        public virtual extern string HFReceiveReserve { [global::System.Runtime.CompilerServices.MethodImplAttribute(global::System.Runtime.CompilerServices.MethodImplOptions.InternalCall)] get; [global::System.Runtime.CompilerServices.MethodImplAttribute(global::System.Runtime.CompilerServices.MethodImplOptions.InternalCall)] set; }
+        [global::System.Runtime.InteropServices.DispIdAttribute(24)]
+        public virtual extern string HFReceiveResp { [global::System.Runtime.CompilerServices.MethodImplAttribute(global::System.Runtime.CompilerServices.MethodImplOptions.InternalCall)] get; [global::System.Runtime.CompilerServices.MethodImplAttribute(global::System.Runtime.CompilerServices.MethodImplOptions.InternalCall)] set; }
+        [global::System.Runtime.InteropServices.DispIdAttribute(25)]
+        public virtual extern string HFReceiveStat { [global::System.Runtime.CompilerServices.MethodImplAttribute(global::System.Runtime.CompilerServices.MethodImplOptions.InternalCall)] get; [global::System.Runtime.CompilerServices.MethodImplAttribute(global::System.Runtime.CompilerServices.MethodImplOptions.InternalCall)] set; }
+        [global::System.Runtime.InteropServices.DispIdAttribute(26)]
+        public virtual extern string HFReceiveData { [global::System.Runtime.CompilerServices.MethodImplAttribute(global::System.Runtime.CompilerServices.MethodImplOptions.InternalCall)] get; [global::System.Runtime.CompilerServices.MethodImplAttribute(global::System.Runtime.CompilerServices.MethodImplOptions.InternalCall)] set; }
+        [global::System.Runtime.InteropServices.DispIdAttribute(27)]
+        public virtual extern int HFReceiveDataLen { [global::System.Runtime.CompilerServices.MethodImplAttribute(global::System.Runtime.CompilerServices.MethodImplOptions.InternalCall)] get; [global::System.Runtime.CompilerServices.MethodImplAttribute(global::System.Runtime.CompilerServices.MethodImplOptions.InternalCall)] set; }
+        [global::System.Runtime.InteropServices.DispIdAttribute(28)]
+        public virtual extern bool CancelFlag { [global::System.Runtime.CompilerServices.MethodImplAttribute(global::System.Runtime.CompilerServices.MethodImplOptions.InternalCall)] get; [global::System.Runtime.CompilerServices.MethodImplAttribute(global::System.Runtime.CompilerServices.MethodImplOptions.InternalCall)] set; }
+        [global::System.Runtime.InteropServices.DispIdAttribute(29)]
+        public virtual extern bool DTRLineControl { [global::System.Runtime.CompilerServices.MethodImplAttribute(global::System.Runtime.CompilerServices.MethodImplOptions.InternalCall)] get; [global::System.Runtime.CompilerServices.MethodImplAttribute(global::System.Runtime.CompilerServices.MethodImplOptions.InternalCall)] set; }
+        [global::System.Runtime.InteropServices.DispIdAttribute(30)]
+        public virtual extern bool RTSLineControl { [global::System.Runtime.CompilerServices.MethodImplAttribute(global::System.Runtime.CompilerServices.MethodImplOptions.InternalCall)] get; [global::System.Runtime.CompilerServices.MethodImplAttribute(global::System.Runtime.CompilerServices.MethodImplOptions.InternalCall)] set; }
+        [global::System.Runtime.InteropServices.DispIdAttribute(31)]
+        public virtual extern bool BreakControl { [global::System.Runtime.CompilerServices.MethodImplAttribute(global::System.Runtime.CompilerServices.MethodImplOptions.InternalCall)] get; [global::System.Runtime.CompilerServices.MethodImplAttribute(global::System.Runtime.CompilerServices.MethodImplOptions.InternalCall)] set; }
+        [global::System.Runtime.InteropServices.DispIdAttribute(32)]
+        public virtual extern string PrinterDeviceName { [global::System.Runtime.CompilerServices.MethodImplAttribute(global::System.Runtime.CompilerServices.MethodImplOptions.InternalCall)] get; [global::System.Runtime.CompilerServices.MethodImplAttribute(global::System.Runtime.CompilerServices.MethodImplOptions.InternalCall)] set; }
+        [global::System.Runtime.InteropServices.DispIdAttribute(33)]
+        public virtual extern bool AutoHandshake { [global::System.Runtime.CompilerServices.MethodImplAttribute(global::System.Runtime.CompilerServices.MethodImplOptions.InternalCall)] get; [global::System.Runtime.CompilerServices.MethodImplAttribute(global::System.Runtime.CompilerServices.MethodImplOptions.InternalCall)] set; }
+        [global::System.Runtime.InteropServices.DispIdAttribute(34)]
+        public virtual extern int SendDelayTime { [global::System.Runtime.CompilerServices.MethodImplAttribute(global::System.Runtime.CompilerServices.MethodImplOptions.InternalCall)] get; [global::System.Runtime.CompilerServices.MethodImplAttribute(global::System.Runtime.CompilerServices.MethodImplOptions.InternalCall)] set; }
+        [global::System.Runtime.InteropServices.DispIdAttribute(35)]
+        public virtual extern int WriteFileTimeOut { [global::System.Runtime.CompilerServices.MethodImplAttribute(global::System.Runtime.CompilerServices.MethodImplOptions.InternalCall)] get; [global::System.Runtime.CompilerServices.MethodImplAttribute(global::System.Runtime.CompilerServices.MethodImplOptions.InternalCall)] set; }
+        [global::System.Runtime.InteropServices.DispIdAttribute(36)]
+        public virtual extern int LogFlag { [global::System.Runtime.CompilerServices.MethodImplAttribute(global::System.Runtime.CompilerServices.MethodImplOptions.InternalCall)] get; [global::System.Runtime.CompilerServices.MethodImplAttribute(global::System.Runtime.CompilerServices.MethodImplOptions.InternalCall)] set; }
+        [global::System.Runtime.InteropServices.DispIdAttribute(37)]
+        public virtual extern string LogFileFolder { [global::System.Runtime.CompilerServices.MethodImplAttribute(global::System.Runtime.CompilerServices.MethodImplOptions.InternalCall)] get; [global::System.Runtime.CompilerServices.MethodImplAttribute(global::System.Runtime.CompilerServices.MethodImplOptions.InternalCall)] set; }
+        public virtual extern event _DPCCAxEvents_pcxCommEventEventHandler pcxCommEvent;
+        public virtual extern event _DPCCAxEvents_pcxReceiveResponseEventEventHandler pcxReceiveResponseEvent;
+        public virtual extern event _DPCCAxEvents_pcxReceiveBinaryReportEventEventHandler pcxReceiveBinaryReportEvent;
+        public virtual extern event _DPCCAxEvents_pcxReceiveDataBCCEventEventHandler pcxReceiveDataBCCEvent;
+        public virtual extern event _DPCCAxEvents_pcxReceiveDataHFEventEventHandler pcxReceiveDataHFEvent;
         /// <summary>
         /// InternalCall with extern means there is no managed body: the runtime forwards the call
         /// to the COM object. PreserveSig hands the control's int status back unchanged, so callers
@@ -34,19 +111,19 @@ namespace PCCAXLib
         /// </summary>
         [global::System.Runtime.InteropServices.DispIdAttribute(38)]
         [global::System.Runtime.CompilerServices.MethodImplAttribute(
-            global::System.Runtime.CompilerServices.MethodImplOptions.InternalCall,
+            global::System.Runtime.CompilerServices.MethodImplOptions.InternalCall |
             global::System.Runtime.CompilerServices.MethodImplOptions.PreserveSig)]
         [return: global::System.Runtime.InteropServices.MarshalAsAttribute(global::System.Runtime.InteropServices.UnmanagedType.I4)]
         public virtual extern int pcxOpenPort();
         [global::System.Runtime.InteropServices.DispIdAttribute(39)]
         [global::System.Runtime.CompilerServices.MethodImplAttribute(
-            global::System.Runtime.CompilerServices.MethodImplOptions.InternalCall,
+            global::System.Runtime.CompilerServices.MethodImplOptions.InternalCall |
             global::System.Runtime.CompilerServices.MethodImplOptions.PreserveSig)]
         [return: global::System.Runtime.InteropServices.MarshalAsAttribute(global::System.Runtime.InteropServices.UnmanagedType.I4)]
         public virtual extern int pcxClosePort();
         [global::System.Runtime.InteropServices.DispIdAttribute(40)]
         [global::System.Runtime.CompilerServices.MethodImplAttribute(
-            global::System.Runtime.CompilerServices.MethodImplOptions.InternalCall,
+            global::System.Runtime.CompilerServices.MethodImplOptions.InternalCall |
             global::System.Runtime.CompilerServices.MethodImplOptions.PreserveSig)]
         [return: global::System.Runtime.InteropServices.MarshalAsAttribute(global::System.Runtime.InteropServices.UnmanagedType.I4)]
         public virtual extern int pcxSendCommandRR(int iRecMode, int lBusyTimeOut);
@@ -56,85 +133,85 @@ namespace PCCAXLib
         /// </summary>
         [global::System.Runtime.InteropServices.DispIdAttribute(41)]
         [global::System.Runtime.CompilerServices.MethodImplAttribute(
-            global::System.Runtime.CompilerServices.MethodImplOptions.InternalCall,
+            global::System.Runtime.CompilerServices.MethodImplOptions.InternalCall |
             global::System.Runtime.CompilerServices.MethodImplOptions.PreserveSig)]
         [return: global::System.Runtime.InteropServices.MarshalAsAttribute(global::System.Runtime.InteropServices.UnmanagedType.I4)]
         public virtual extern int pcxSendCommand();
         [global::System.Runtime.InteropServices.DispIdAttribute(42)]
         [global::System.Runtime.CompilerServices.MethodImplAttribute(
-            global::System.Runtime.CompilerServices.MethodImplOptions.InternalCall,
+            global::System.Runtime.CompilerServices.MethodImplOptions.InternalCall |
             global::System.Runtime.CompilerServices.MethodImplOptions.PreserveSig)]
         [return: global::System.Runtime.InteropServices.MarshalAsAttribute(global::System.Runtime.InteropServices.UnmanagedType.I4)]
         public virtual extern int pcxReceiveResponse(int iRecMode, int lBusyTimeOut);
         [global::System.Runtime.InteropServices.DispIdAttribute(43)]
         [global::System.Runtime.CompilerServices.MethodImplAttribute(
-            global::System.Runtime.CompilerServices.MethodImplOptions.InternalCall,
+            global::System.Runtime.CompilerServices.MethodImplOptions.InternalCall |
             global::System.Runtime.CompilerServices.MethodImplOptions.PreserveSig)]
         [return: global::System.Runtime.InteropServices.MarshalAsAttribute(global::System.Runtime.InteropServices.UnmanagedType.I4)]
         public virtual extern int pcxSendDataBCCRR(int lResponseMode, int lRetryCount);
         [global::System.Runtime.InteropServices.DispIdAttribute(44)]
         [global::System.Runtime.CompilerServices.MethodImplAttribute(
-            global::System.Runtime.CompilerServices.MethodImplOptions.InternalCall,
+            global::System.Runtime.CompilerServices.MethodImplOptions.InternalCall |
             global::System.Runtime.CompilerServices.MethodImplOptions.PreserveSig)]
         [return: global::System.Runtime.InteropServices.MarshalAsAttribute(global::System.Runtime.InteropServices.UnmanagedType.I4)]
         public virtual extern int pcxSendData(int lACKCheck, int lRetryCount, int lStxEtxBcc);
         [global::System.Runtime.InteropServices.DispIdAttribute(45)]
         [global::System.Runtime.CompilerServices.MethodImplAttribute(
-            global::System.Runtime.CompilerServices.MethodImplOptions.InternalCall,
+            global::System.Runtime.CompilerServices.MethodImplOptions.InternalCall |
             global::System.Runtime.CompilerServices.MethodImplOptions.PreserveSig)]
         [return: global::System.Runtime.InteropServices.MarshalAsAttribute(global::System.Runtime.InteropServices.UnmanagedType.I4)]
         public virtual extern int pcxReceiveData(int lResponseMode, int lACKResponse, int lStxEtxBcc);
         [global::System.Runtime.InteropServices.DispIdAttribute(46)]
         [global::System.Runtime.CompilerServices.MethodImplAttribute(
-            global::System.Runtime.CompilerServices.MethodImplOptions.InternalCall,
+            global::System.Runtime.CompilerServices.MethodImplOptions.InternalCall |
             global::System.Runtime.CompilerServices.MethodImplOptions.PreserveSig)]
         [return: global::System.Runtime.InteropServices.MarshalAsAttribute(global::System.Runtime.InteropServices.UnmanagedType.I4)]
         public virtual extern int pcxReceiveDataHF(int lResponseMode, int lACKJudge);
         [global::System.Runtime.InteropServices.DispIdAttribute(47)]
         [global::System.Runtime.CompilerServices.MethodImplAttribute(
-            global::System.Runtime.CompilerServices.MethodImplOptions.InternalCall,
+            global::System.Runtime.CompilerServices.MethodImplOptions.InternalCall |
             global::System.Runtime.CompilerServices.MethodImplOptions.PreserveSig)]
         [return: global::System.Runtime.InteropServices.MarshalAsAttribute(global::System.Runtime.InteropServices.UnmanagedType.I4)]
         public virtual extern int pcxComBufferClear(int lTxRxFlag);
         [global::System.Runtime.InteropServices.DispIdAttribute(48)]
         [global::System.Runtime.CompilerServices.MethodImplAttribute(
-            global::System.Runtime.CompilerServices.MethodImplOptions.InternalCall,
+            global::System.Runtime.CompilerServices.MethodImplOptions.InternalCall |
             global::System.Runtime.CompilerServices.MethodImplOptions.PreserveSig)]
         [return: global::System.Runtime.InteropServices.MarshalAsAttribute(global::System.Runtime.InteropServices.UnmanagedType.I4)]
         public virtual extern int pcxSendBinaryCommandRR(int lResponseMode, int lRetryCount);
         [global::System.Runtime.InteropServices.DispIdAttribute(49)]
         [global::System.Runtime.CompilerServices.MethodImplAttribute(
-            global::System.Runtime.CompilerServices.MethodImplOptions.InternalCall,
+            global::System.Runtime.CompilerServices.MethodImplOptions.InternalCall |
             global::System.Runtime.CompilerServices.MethodImplOptions.PreserveSig)]
         [return: global::System.Runtime.InteropServices.MarshalAsAttribute(global::System.Runtime.InteropServices.UnmanagedType.I4)]
         public virtual extern int pcxSendBinaryCommand(int lRetryCount);
         [global::System.Runtime.InteropServices.DispIdAttribute(50)]
         [global::System.Runtime.CompilerServices.MethodImplAttribute(
-            global::System.Runtime.CompilerServices.MethodImplOptions.InternalCall,
+            global::System.Runtime.CompilerServices.MethodImplOptions.InternalCall |
             global::System.Runtime.CompilerServices.MethodImplOptions.PreserveSig)]
         [return: global::System.Runtime.InteropServices.MarshalAsAttribute(global::System.Runtime.InteropServices.UnmanagedType.I4)]
         public virtual extern int pcxReceiveBinaryReport(int lResponseMode, int lRetryCount);
         [global::System.Runtime.InteropServices.DispIdAttribute(51)]
         [global::System.Runtime.CompilerServices.MethodImplAttribute(
-            global::System.Runtime.CompilerServices.MethodImplOptions.InternalCall,
+            global::System.Runtime.CompilerServices.MethodImplOptions.InternalCall |
             global::System.Runtime.CompilerServices.MethodImplOptions.PreserveSig)]
         [return: global::System.Runtime.InteropServices.MarshalAsAttribute(global::System.Runtime.InteropServices.UnmanagedType.I4)]
         public virtual extern int pcxSendBinaryData();
         [global::System.Runtime.InteropServices.DispIdAttribute(52)]
         [global::System.Runtime.CompilerServices.MethodImplAttribute(
-            global::System.Runtime.CompilerServices.MethodImplOptions.InternalCall,
+            global::System.Runtime.CompilerServices.MethodImplOptions.InternalCall |
             global::System.Runtime.CompilerServices.MethodImplOptions.PreserveSig)]
         [return: global::System.Runtime.InteropServices.MarshalAsAttribute(global::System.Runtime.InteropServices.UnmanagedType.I4)]
         public virtual extern int pcxReceiveBinaryData();
         [global::System.Runtime.InteropServices.DispIdAttribute(53)]
         [global::System.Runtime.CompilerServices.MethodImplAttribute(
-            global::System.Runtime.CompilerServices.MethodImplOptions.InternalCall,
+            global::System.Runtime.CompilerServices.MethodImplOptions.InternalCall |
             global::System.Runtime.CompilerServices.MethodImplOptions.PreserveSig)]
         [return: global::System.Runtime.InteropServices.MarshalAsAttribute(global::System.Runtime.InteropServices.UnmanagedType.I4)]
         public virtual extern int pcxPrintJobClear();
         [global::System.Runtime.InteropServices.DispIdAttribute(54)]
         [global::System.Runtime.CompilerServices.MethodImplAttribute(
-            global::System.Runtime.CompilerServices.MethodImplOptions.InternalCall,
+            global::System.Runtime.CompilerServices.MethodImplOptions.InternalCall |
             global::System.Runtime.CompilerServices.MethodImplOptions.PreserveSig)]
         [return: global::System.Runtime.InteropServices.MarshalAsAttribute(global::System.Runtime.InteropServices.UnmanagedType.I4)]
         public virtual extern int pcxSendDataHFRR(int lResponseMode, int lACKJudge);
@@ -143,7 +220,7 @@ namespace PCCAXLib
         /// </summary>
         [global::System.Runtime.InteropServices.DispIdAttribute(55)]
         [global::System.Runtime.CompilerServices.MethodImplAttribute(
-            global::System.Runtime.CompilerServices.MethodImplOptions.InternalCall,
+            global::System.Runtime.CompilerServices.MethodImplOptions.InternalCall |
             global::System.Runtime.CompilerServices.MethodImplOptions.PreserveSig)]
         public virtual extern void pcxResPropertyClear();
         /// <summary>
@@ -152,7 +229,7 @@ namespace PCCAXLib
         /// </summary>
         [global::System.Runtime.InteropServices.DispIdAttribute(56)]
         [global::System.Runtime.CompilerServices.MethodImplAttribute(
-            global::System.Runtime.CompilerServices.MethodImplOptions.InternalCall,
+            global::System.Runtime.CompilerServices.MethodImplOptions.InternalCall |
             global::System.Runtime.CompilerServices.MethodImplOptions.PreserveSig)]
         [return: global::System.Runtime.InteropServices.MarshalAsAttribute(global::System.Runtime.InteropServices.UnmanagedType.BStr)]
         public virtual extern string pcxCharAscHConv(
@@ -164,13 +241,13 @@ namespace PCCAXLib
         /// </summary>
         [global::System.Runtime.InteropServices.DispIdAttribute(57)]
         [global::System.Runtime.CompilerServices.MethodImplAttribute(
-            global::System.Runtime.CompilerServices.MethodImplOptions.InternalCall,
+            global::System.Runtime.CompilerServices.MethodImplOptions.InternalCall |
             global::System.Runtime.CompilerServices.MethodImplOptions.PreserveSig)]
         [return: global::System.Runtime.InteropServices.MarshalAsAttribute(global::System.Runtime.InteropServices.UnmanagedType.BStr)]
         public virtual extern string pcxDataSumCalc([global::System.Runtime.InteropServices.MarshalAsAttribute(global::System.Runtime.InteropServices.UnmanagedType.BStr)] string csQSumStr);
         [global::System.Runtime.InteropServices.DispIdAttribute(58)]
         [global::System.Runtime.CompilerServices.MethodImplAttribute(
-            global::System.Runtime.CompilerServices.MethodImplOptions.InternalCall,
+            global::System.Runtime.CompilerServices.MethodImplOptions.InternalCall |
             global::System.Runtime.CompilerServices.MethodImplOptions.PreserveSig)]
         [return: global::System.Runtime.InteropServices.MarshalAsAttribute(global::System.Runtime.InteropServices.UnmanagedType.BStr)]
         public virtual extern string pcxJISconvSJIS(
@@ -188,109 +265,183 @@ namespace PCCAXLib
     [global::System.Runtime.InteropServices.GuidAttribute("B5373058-A8BA-4D7B-88EB-7F0127B7A4EC")]
     public interface _DPCCAx
     {
+        [global::System.Runtime.InteropServices.DispIdAttribute(1)]
+        string GetPortNames { get; set; }
+        [global::System.Runtime.InteropServices.DispIdAttribute(2)]
+        int PortNo { get; set; }
+        [global::System.Runtime.InteropServices.DispIdAttribute(3)]
+        int BaudRate { get; set; }
+        [global::System.Runtime.InteropServices.DispIdAttribute(4)]
+        string DataBit { get; set; }
+        [global::System.Runtime.InteropServices.DispIdAttribute(5)]
+        string Parity { get; set; }
+        [global::System.Runtime.InteropServices.DispIdAttribute(6)]
+        bool DSRCheck { get; set; }
+        [global::System.Runtime.InteropServices.DispIdAttribute(7)]
+        bool CTSCheck { get; set; }
+        [global::System.Runtime.InteropServices.DispIdAttribute(8)]
+        int TXBufferSize { get; set; }
+        [global::System.Runtime.InteropServices.DispIdAttribute(9)]
+        int RXBufferSize { get; set; }
+        [global::System.Runtime.InteropServices.DispIdAttribute(10)]
+        int ACKTimer { get; set; }
+        [global::System.Runtime.InteropServices.DispIdAttribute(11)]
+        int ResponseTimer { get; set; }
+        [global::System.Runtime.InteropServices.DispIdAttribute(12)]
+        string GetCommStatus { get; set; }
+        [global::System.Runtime.InteropServices.DispIdAttribute(13)]
+        bool Claimed { get; set; }
+        [global::System.Runtime.InteropServices.DispIdAttribute(14)]
+        string Version { get; set; }
+        [global::System.Runtime.InteropServices.DispIdAttribute(15)]
+        int EventMask { get; set; }
+        [global::System.Runtime.InteropServices.DispIdAttribute(16)]
+        string SendData { get; set; }
+        [global::System.Runtime.InteropServices.DispIdAttribute(17)]
+        string ReceiveData { get; set; }
+        [global::System.Runtime.InteropServices.DispIdAttribute(18)]
+        int ReceiveDataLen { get; set; }
+        [global::System.Runtime.InteropServices.DispIdAttribute(19)]
+        string PollCmdComSts { get; set; }
+        [global::System.Runtime.InteropServices.DispIdAttribute(20)]
+        string PollCmdSen { get; set; }
+        [global::System.Runtime.InteropServices.DispIdAttribute(21)]
+        string PollCmdErr { get; set; }
+        [global::System.Runtime.InteropServices.DispIdAttribute(22)]
+        string PollCmdResData { get; set; }
+        [global::System.Runtime.InteropServices.DispIdAttribute(23)]
+        string HFReceiveReserve { get; set; }
+        [global::System.Runtime.InteropServices.DispIdAttribute(24)]
+        string HFReceiveResp { get; set; }
+        [global::System.Runtime.InteropServices.DispIdAttribute(25)]
+        string HFReceiveStat { get; set; }
+        [global::System.Runtime.InteropServices.DispIdAttribute(26)]
+        string HFReceiveData { get; set; }
+        [global::System.Runtime.InteropServices.DispIdAttribute(27)]
+        int HFReceiveDataLen { get; set; }
+        [global::System.Runtime.InteropServices.DispIdAttribute(28)]
+        bool CancelFlag { get; set; }
+        [global::System.Runtime.InteropServices.DispIdAttribute(29)]
+        bool DTRLineControl { get; set; }
+        [global::System.Runtime.InteropServices.DispIdAttribute(30)]
+        bool RTSLineControl { get; set; }
+        [global::System.Runtime.InteropServices.DispIdAttribute(31)]
+        bool BreakControl { get; set; }
+        [global::System.Runtime.InteropServices.DispIdAttribute(32)]
+        string PrinterDeviceName { get; set; }
+        [global::System.Runtime.InteropServices.DispIdAttribute(33)]
+        bool AutoHandshake { get; set; }
+        [global::System.Runtime.InteropServices.DispIdAttribute(34)]
+        int SendDelayTime { get; set; }
+        [global::System.Runtime.InteropServices.DispIdAttribute(35)]
+        int WriteFileTimeOut { get; set; }
+        [global::System.Runtime.InteropServices.DispIdAttribute(36)]
+        int LogFlag { get; set; }
+        [global::System.Runtime.InteropServices.DispIdAttribute(37)]
+        string LogFileFolder { get; set; }
         /// <summary>
         /// The ids here mirror PCCAxClass one for one; changing one side alone breaks the class's
         /// implementation of this interface.
         /// </summary>
         [global::System.Runtime.InteropServices.DispIdAttribute(38)]
         [global::System.Runtime.CompilerServices.MethodImplAttribute(
-            global::System.Runtime.CompilerServices.MethodImplOptions.InternalCall,
+            global::System.Runtime.CompilerServices.MethodImplOptions.InternalCall |
             global::System.Runtime.CompilerServices.MethodImplOptions.PreserveSig)]
         [return: global::System.Runtime.InteropServices.MarshalAsAttribute(global::System.Runtime.InteropServices.UnmanagedType.I4)]
         int pcxOpenPort();
         [global::System.Runtime.InteropServices.DispIdAttribute(39)]
         [global::System.Runtime.CompilerServices.MethodImplAttribute(
-            global::System.Runtime.CompilerServices.MethodImplOptions.InternalCall,
+            global::System.Runtime.CompilerServices.MethodImplOptions.InternalCall |
             global::System.Runtime.CompilerServices.MethodImplOptions.PreserveSig)]
         [return: global::System.Runtime.InteropServices.MarshalAsAttribute(global::System.Runtime.InteropServices.UnmanagedType.I4)]
         int pcxClosePort();
         [global::System.Runtime.InteropServices.DispIdAttribute(40)]
         [global::System.Runtime.CompilerServices.MethodImplAttribute(
-            global::System.Runtime.CompilerServices.MethodImplOptions.InternalCall,
+            global::System.Runtime.CompilerServices.MethodImplOptions.InternalCall |
             global::System.Runtime.CompilerServices.MethodImplOptions.PreserveSig)]
         [return: global::System.Runtime.InteropServices.MarshalAsAttribute(global::System.Runtime.InteropServices.UnmanagedType.I4)]
         int pcxSendCommandRR(int iRecMode, int lBusyTimeOut);
         [global::System.Runtime.InteropServices.DispIdAttribute(41)]
         [global::System.Runtime.CompilerServices.MethodImplAttribute(
-            global::System.Runtime.CompilerServices.MethodImplOptions.InternalCall,
+            global::System.Runtime.CompilerServices.MethodImplOptions.InternalCall |
             global::System.Runtime.CompilerServices.MethodImplOptions.PreserveSig)]
         [return: global::System.Runtime.InteropServices.MarshalAsAttribute(global::System.Runtime.InteropServices.UnmanagedType.I4)]
         int pcxSendCommand();
         [global::System.Runtime.InteropServices.DispIdAttribute(42)]
         [global::System.Runtime.CompilerServices.MethodImplAttribute(
-            global::System.Runtime.CompilerServices.MethodImplOptions.InternalCall,
+            global::System.Runtime.CompilerServices.MethodImplOptions.InternalCall |
             global::System.Runtime.CompilerServices.MethodImplOptions.PreserveSig)]
         [return: global::System.Runtime.InteropServices.MarshalAsAttribute(global::System.Runtime.InteropServices.UnmanagedType.I4)]
         int pcxReceiveResponse(int iRecMode, int lBusyTimeOut);
         [global::System.Runtime.InteropServices.DispIdAttribute(43)]
         [global::System.Runtime.CompilerServices.MethodImplAttribute(
-            global::System.Runtime.CompilerServices.MethodImplOptions.InternalCall,
+            global::System.Runtime.CompilerServices.MethodImplOptions.InternalCall |
             global::System.Runtime.CompilerServices.MethodImplOptions.PreserveSig)]
         [return: global::System.Runtime.InteropServices.MarshalAsAttribute(global::System.Runtime.InteropServices.UnmanagedType.I4)]
         int pcxSendDataBCCRR(int lResponseMode, int lRetryCount);
         [global::System.Runtime.InteropServices.DispIdAttribute(44)]
         [global::System.Runtime.CompilerServices.MethodImplAttribute(
-            global::System.Runtime.CompilerServices.MethodImplOptions.InternalCall,
+            global::System.Runtime.CompilerServices.MethodImplOptions.InternalCall |
             global::System.Runtime.CompilerServices.MethodImplOptions.PreserveSig)]
         [return: global::System.Runtime.InteropServices.MarshalAsAttribute(global::System.Runtime.InteropServices.UnmanagedType.I4)]
         int pcxSendData(int lACKCheck, int lRetryCount, int lStxEtxBcc);
         [global::System.Runtime.InteropServices.DispIdAttribute(45)]
         [global::System.Runtime.CompilerServices.MethodImplAttribute(
-            global::System.Runtime.CompilerServices.MethodImplOptions.InternalCall,
+            global::System.Runtime.CompilerServices.MethodImplOptions.InternalCall |
             global::System.Runtime.CompilerServices.MethodImplOptions.PreserveSig)]
         [return: global::System.Runtime.InteropServices.MarshalAsAttribute(global::System.Runtime.InteropServices.UnmanagedType.I4)]
         int pcxReceiveData(int lResponseMode, int lACKResponse, int lStxEtxBcc);
         [global::System.Runtime.InteropServices.DispIdAttribute(46)]
         [global::System.Runtime.CompilerServices.MethodImplAttribute(
-            global::System.Runtime.CompilerServices.MethodImplOptions.InternalCall,
+            global::System.Runtime.CompilerServices.MethodImplOptions.InternalCall |
             global::System.Runtime.CompilerServices.MethodImplOptions.PreserveSig)]
         [return: global::System.Runtime.InteropServices.MarshalAsAttribute(global::System.Runtime.InteropServices.UnmanagedType.I4)]
         int pcxReceiveDataHF(int lResponseMode, int lACKJudge);
         [global::System.Runtime.InteropServices.DispIdAttribute(47)]
         [global::System.Runtime.CompilerServices.MethodImplAttribute(
-            global::System.Runtime.CompilerServices.MethodImplOptions.InternalCall,
+            global::System.Runtime.CompilerServices.MethodImplOptions.InternalCall |
             global::System.Runtime.CompilerServices.MethodImplOptions.PreserveSig)]
         [return: global::System.Runtime.InteropServices.MarshalAsAttribute(global::System.Runtime.InteropServices.UnmanagedType.I4)]
         int pcxComBufferClear(int lTxRxFlag);
         [global::System.Runtime.InteropServices.DispIdAttribute(48)]
         [global::System.Runtime.CompilerServices.MethodImplAttribute(
-            global::System.Runtime.CompilerServices.MethodImplOptions.InternalCall,
+            global::System.Runtime.CompilerServices.MethodImplOptions.InternalCall |
             global::System.Runtime.CompilerServices.MethodImplOptions.PreserveSig)]
         [return: global::System.Runtime.InteropServices.MarshalAsAttribute(global::System.Runtime.InteropServices.UnmanagedType.I4)]
         int pcxSendBinaryCommandRR(int lResponseMode, int lRetryCount);
         [global::System.Runtime.InteropServices.DispIdAttribute(49)]
         [global::System.Runtime.CompilerServices.MethodImplAttribute(
-            global::System.Runtime.CompilerServices.MethodImplOptions.InternalCall,
+            global::System.Runtime.CompilerServices.MethodImplOptions.InternalCall |
             global::System.Runtime.CompilerServices.MethodImplOptions.PreserveSig)]
         [return: global::System.Runtime.InteropServices.MarshalAsAttribute(global::System.Runtime.InteropServices.UnmanagedType.I4)]
         int pcxSendBinaryCommand(int lRetryCount);
         [global::System.Runtime.InteropServices.DispIdAttribute(50)]
         [global::System.Runtime.CompilerServices.MethodImplAttribute(
-            global::System.Runtime.CompilerServices.MethodImplOptions.InternalCall,
+            global::System.Runtime.CompilerServices.MethodImplOptions.InternalCall |
             global::System.Runtime.CompilerServices.MethodImplOptions.PreserveSig)]
         [return: global::System.Runtime.InteropServices.MarshalAsAttribute(global::System.Runtime.InteropServices.UnmanagedType.I4)]
         int pcxReceiveBinaryReport(int lResponseMode, int lRetryCount);
         [global::System.Runtime.InteropServices.DispIdAttribute(51)]
         [global::System.Runtime.CompilerServices.MethodImplAttribute(
-            global::System.Runtime.CompilerServices.MethodImplOptions.InternalCall,
+            global::System.Runtime.CompilerServices.MethodImplOptions.InternalCall |
             global::System.Runtime.CompilerServices.MethodImplOptions.PreserveSig)]
         [return: global::System.Runtime.InteropServices.MarshalAsAttribute(global::System.Runtime.InteropServices.UnmanagedType.I4)]
         int pcxSendBinaryData();
         [global::System.Runtime.InteropServices.DispIdAttribute(52)]
         [global::System.Runtime.CompilerServices.MethodImplAttribute(
-            global::System.Runtime.CompilerServices.MethodImplOptions.InternalCall,
+            global::System.Runtime.CompilerServices.MethodImplOptions.InternalCall |
             global::System.Runtime.CompilerServices.MethodImplOptions.PreserveSig)]
         [return: global::System.Runtime.InteropServices.MarshalAsAttribute(global::System.Runtime.InteropServices.UnmanagedType.I4)]
         int pcxReceiveBinaryData();
         [global::System.Runtime.InteropServices.DispIdAttribute(53)]
         [global::System.Runtime.CompilerServices.MethodImplAttribute(
-            global::System.Runtime.CompilerServices.MethodImplOptions.InternalCall,
+            global::System.Runtime.CompilerServices.MethodImplOptions.InternalCall |
             global::System.Runtime.CompilerServices.MethodImplOptions.PreserveSig)]
         [return: global::System.Runtime.InteropServices.MarshalAsAttribute(global::System.Runtime.InteropServices.UnmanagedType.I4)]
         int pcxPrintJobClear();
         [global::System.Runtime.InteropServices.DispIdAttribute(54)]
         [global::System.Runtime.CompilerServices.MethodImplAttribute(
-            global::System.Runtime.CompilerServices.MethodImplOptions.InternalCall,
+            global::System.Runtime.CompilerServices.MethodImplOptions.InternalCall |
             global::System.Runtime.CompilerServices.MethodImplOptions.PreserveSig)]
         [return: global::System.Runtime.InteropServices.MarshalAsAttribute(global::System.Runtime.InteropServices.UnmanagedType.I4)]
         int pcxSendDataHFRR(int lResponseMode, int lACKJudge);
@@ -300,12 +451,12 @@ namespace PCCAXLib
         /// </summary>
         [global::System.Runtime.InteropServices.DispIdAttribute(55)]
         [global::System.Runtime.CompilerServices.MethodImplAttribute(
-            global::System.Runtime.CompilerServices.MethodImplOptions.InternalCall,
+            global::System.Runtime.CompilerServices.MethodImplOptions.InternalCall |
             global::System.Runtime.CompilerServices.MethodImplOptions.PreserveSig)]
         void pcxResPropertyClear();
         [global::System.Runtime.InteropServices.DispIdAttribute(56)]
         [global::System.Runtime.CompilerServices.MethodImplAttribute(
-            global::System.Runtime.CompilerServices.MethodImplOptions.InternalCall,
+            global::System.Runtime.CompilerServices.MethodImplOptions.InternalCall |
             global::System.Runtime.CompilerServices.MethodImplOptions.PreserveSig)]
         [return: global::System.Runtime.InteropServices.MarshalAsAttribute(global::System.Runtime.InteropServices.UnmanagedType.BStr)]
         string pcxCharAscHConv(
@@ -313,13 +464,13 @@ namespace PCCAXLib
             [global::System.Runtime.InteropServices.MarshalAsAttribute(global::System.Runtime.InteropServices.UnmanagedType.BStr)] string csQConvStr);
         [global::System.Runtime.InteropServices.DispIdAttribute(57)]
         [global::System.Runtime.CompilerServices.MethodImplAttribute(
-            global::System.Runtime.CompilerServices.MethodImplOptions.InternalCall,
+            global::System.Runtime.CompilerServices.MethodImplOptions.InternalCall |
             global::System.Runtime.CompilerServices.MethodImplOptions.PreserveSig)]
         [return: global::System.Runtime.InteropServices.MarshalAsAttribute(global::System.Runtime.InteropServices.UnmanagedType.BStr)]
         string pcxDataSumCalc([global::System.Runtime.InteropServices.MarshalAsAttribute(global::System.Runtime.InteropServices.UnmanagedType.BStr)] string csQSumStr);
         [global::System.Runtime.InteropServices.DispIdAttribute(58)]
         [global::System.Runtime.CompilerServices.MethodImplAttribute(
-            global::System.Runtime.CompilerServices.MethodImplOptions.InternalCall,
+            global::System.Runtime.CompilerServices.MethodImplOptions.InternalCall |
             global::System.Runtime.CompilerServices.MethodImplOptions.PreserveSig)]
         [return: global::System.Runtime.InteropServices.MarshalAsAttribute(global::System.Runtime.InteropServices.UnmanagedType.BStr)]
         string pcxJISconvSJIS(
@@ -342,31 +493,56 @@ namespace PCCAXLib
         /// </summary>
         [global::System.Runtime.InteropServices.DispIdAttribute(1)]
         [global::System.Runtime.CompilerServices.MethodImplAttribute(
-            global::System.Runtime.CompilerServices.MethodImplOptions.InternalCall,
+            global::System.Runtime.CompilerServices.MethodImplOptions.InternalCall |
             global::System.Runtime.CompilerServices.MethodImplOptions.PreserveSig)]
         void pcxCommEvent(int lEvent);
         [global::System.Runtime.InteropServices.DispIdAttribute(2)]
         [global::System.Runtime.CompilerServices.MethodImplAttribute(
-            global::System.Runtime.CompilerServices.MethodImplOptions.InternalCall,
+            global::System.Runtime.CompilerServices.MethodImplOptions.InternalCall |
             global::System.Runtime.CompilerServices.MethodImplOptions.PreserveSig)]
         void pcxReceiveResponseEvent(int lResponse);
         [global::System.Runtime.InteropServices.DispIdAttribute(3)]
         [global::System.Runtime.CompilerServices.MethodImplAttribute(
-            global::System.Runtime.CompilerServices.MethodImplOptions.InternalCall,
+            global::System.Runtime.CompilerServices.MethodImplOptions.InternalCall |
             global::System.Runtime.CompilerServices.MethodImplOptions.PreserveSig)]
         void pcxReceiveBinaryReportEvent(int lBinaryReport);
         [global::System.Runtime.InteropServices.DispIdAttribute(4)]
         [global::System.Runtime.CompilerServices.MethodImplAttribute(
-            global::System.Runtime.CompilerServices.MethodImplOptions.InternalCall,
+            global::System.Runtime.CompilerServices.MethodImplOptions.InternalCall |
             global::System.Runtime.CompilerServices.MethodImplOptions.PreserveSig)]
         void pcxReceiveDataBCCEvent(int lResponse);
         [global::System.Runtime.InteropServices.DispIdAttribute(5)]
         [global::System.Runtime.CompilerServices.MethodImplAttribute(
-            global::System.Runtime.CompilerServices.MethodImplOptions.InternalCall,
+            global::System.Runtime.CompilerServices.MethodImplOptions.InternalCall |
             global::System.Runtime.CompilerServices.MethodImplOptions.PreserveSig)]
         void pcxReceiveDataHFEvent(int lResponse);
     }
 
+    /// <summary>
+    /// The coclass interface: the control's methods and properties together with its events, so
+    /// one reference reaches both.
+    /// </summary>
+    [global::System.Runtime.InteropServices.ComImportAttribute]
+    [global::System.Runtime.InteropServices.GuidAttribute("B5373058-A8BA-4D7B-88EB-7F0127B7A4EC")]
+    [global::System.Runtime.InteropServices.CoClassAttribute(typeof(PCCAxClass))]
+    public interface PCCAx : _DPCCAx, _DPCCAxEvents_Event
+    {
+    }
+    /// <summary>
+    /// The control's five events as .NET events; _DPCCAxEvents_EventProvider joins them to the
+    /// connection point.
+    /// </summary>
+    [global::System.Runtime.InteropServices.ComEventInterfaceAttribute(typeof(_DPCCAxEvents), typeof(_DPCCAxEvents_EventProvider))]
+    [global::System.Runtime.InteropServices.TypeLibTypeAttribute(((short)(16)))]
+    [global::System.Runtime.InteropServices.ComVisibleAttribute(false)]
+    public interface _DPCCAxEvents_Event
+    {
+        event _DPCCAxEvents_pcxCommEventEventHandler pcxCommEvent;
+        event _DPCCAxEvents_pcxReceiveResponseEventEventHandler pcxReceiveResponseEvent;
+        event _DPCCAxEvents_pcxReceiveBinaryReportEventEventHandler pcxReceiveBinaryReportEvent;
+        event _DPCCAxEvents_pcxReceiveDataBCCEventEventHandler pcxReceiveDataBCCEvent;
+        event _DPCCAxEvents_pcxReceiveDataHFEventEventHandler pcxReceiveDataHFEvent;
+    }
     /// <summary>
     /// The sink object is handed to the control's connection point and receives the five events. It
     /// is hidden from type-library viewers and exposes no class interface of its own.

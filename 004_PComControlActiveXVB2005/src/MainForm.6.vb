@@ -12,39 +12,39 @@ Partial Friend Class MainForm
             ' Val reads only the leading number in the text, so a code followed by other
             ' characters still matches on that number.
             Select Case VB.Val(RetVal.Text)
-                Case PCCTESTLib.RetValues.RetValueOK
+                Case RET_PCX_SUCCESS
                     RetMsg.BackColor = System.Drawing.ColorTranslator.FromOle(RGB(0, 192, 0))
                     RetMsg.Text = "OK"
                     RetVal.BackColor = System.Drawing.ColorTranslator.FromOle(RGB(0, 192, 0))
-                Case PCCTESTLib.RetValues.RetValueCmdOK
+                Case RET_PCX_EVENT_SUCCESS
                     RetMsg.BackColor = System.Drawing.ColorTranslator.FromOle(RGB(0, 191, 255))
                     RetMsg.Text = "OK"
                     RetVal.BackColor = System.Drawing.ColorTranslator.FromOle(RGB(0, 191, 255))
-                Case PCCTESTLib.RetValues.RetValueACK
+                Case RET_PCX_ACK
                     RetMsg.BackColor = System.Drawing.ColorTranslator.FromOle(RGB(0, 192, 0))
                     RetMsg.Text = "ACK"
                     RetVal.BackColor = System.Drawing.ColorTranslator.FromOle(RGB(0, 192, 0))
-                Case PCCTESTLib.RetValues.RetValueRESPONSE
+                Case RET_PCX_RESPONSE
                     RetMsg.BackColor = System.Drawing.ColorTranslator.FromOle(RGB(0, 192, 0))
                     RetMsg.Text = "RESPONSE"
                     RetVal.BackColor = System.Drawing.ColorTranslator.FromOle(RGB(0, 192, 0))
-                Case PCCTESTLib.RetValues.RetValueFAILURE
+                Case RET_PCX_FAILURE
                     RetMsg.BackColor = System.Drawing.ColorTranslator.FromOle(RGB(0, 192, 0))
                     RetMsg.Text = "FAILURE"
                     RetVal.BackColor = System.Drawing.ColorTranslator.FromOle(RGB(0, 192, 0))
-                Case PCCTESTLib.RetValues.RetValueNAK
+                Case RET_PCX_NAK
                     RetMsg.BackColor = System.Drawing.ColorTranslator.FromOle(RGB(0, 192, 0))
                     RetMsg.Text = "NAK"
                     RetVal.BackColor = System.Drawing.ColorTranslator.FromOle(RGB(0, 192, 0))
-                Case PCCTESTLib.RetValues.RetValueREADY
+                Case RET_PCX_READY
                     RetMsg.BackColor = System.Drawing.ColorTranslator.FromOle(RGB(0, 192, 0))
                     RetMsg.Text = "READY"
                     RetVal.BackColor = System.Drawing.ColorTranslator.FromOle(RGB(0, 192, 0))
-                Case PCCTESTLib.RetValues.RetValueBUSY
+                Case RET_PCX_BUSY
                     RetMsg.BackColor = System.Drawing.ColorTranslator.FromOle(RGB(255, 128, 255))
                     RetMsg.Text = "BUSY"
                     RetVal.BackColor = System.Drawing.ColorTranslator.FromOle(RGB(255, 128, 255))
-                Case PCCTESTLib.RetValues.RetValueCANCELED
+                Case RET_PCX_CANCELED
                     RetMsg.BackColor = System.Drawing.ColorTranslator.FromOle(RGB(255, 255, 128))
                     RetMsg.Text = "CANCELED"
                     RetVal.BackColor = System.Drawing.ColorTranslator.FromOle(RGB(255, 255, 128))
@@ -53,43 +53,43 @@ Partial Friend Class MainForm
                     ' This calls the CancelFlag button's handler directly so the option selected
                     ' just above takes effect. MainForm_Load uses the same pair of steps.
                     Call CancelFlag_Click(CancelFlag, New System.EventArgs())
-                Case PCCTESTLib.RetValues.RetValuePARAMERR
+                Case RET_PCX_ERR_PARAM
                     RetMsg.BackColor = System.Drawing.ColorTranslator.FromOle(RGB(255, 0, 0))
                     RetMsg.Text = "PARAM ERR"
                     RetVal.BackColor = System.Drawing.ColorTranslator.FromOle(RGB(255, 0, 0))
-                Case PCCTESTLib.RetValues.RetValuePORTERR
+                Case RET_PCX_ERR_PORT
                     RetMsg.BackColor = System.Drawing.ColorTranslator.FromOle(RGB(255, 0, 0))
                     RetMsg.Text = "PORT ERR"
                     RetVal.BackColor = System.Drawing.ColorTranslator.FromOle(RGB(255, 0, 0))
-                Case PCCTESTLib.RetValues.RetValueRESTOUT
+                Case RET_PCX_ERR_RES_TIMEOUT
                     RetMsg.BackColor = System.Drawing.ColorTranslator.FromOle(RGB(255, 0, 0))
                     RetMsg.Text = "RES TIMEOUT"
                     RetVal.BackColor = System.Drawing.ColorTranslator.FromOle(RGB(255, 0, 0))
-                Case PCCTESTLib.RetValues.RetValueCTSOUT
+                Case RET_PCX_ERR_CTS_TIMEOUT
                     RetMsg.BackColor = System.Drawing.ColorTranslator.FromOle(RGB(255, 0, 0))
                     RetMsg.Text = "CTS TIMEOUT"
                     RetVal.BackColor = System.Drawing.ColorTranslator.FromOle(RGB(255, 0, 0))
-                Case PCCTESTLib.RetValues.RetValueDSRERR
+                Case RET_PCX_ERR_DSR_TIMEOUT
                     RetMsg.BackColor = System.Drawing.ColorTranslator.FromOle(RGB(255, 0, 0))
                     RetMsg.Text = "DSR ERR"
                     RetVal.BackColor = System.Drawing.ColorTranslator.FromOle(RGB(255, 0, 0))
-                Case PCCTESTLib.RetValues.RetValueBUSYOUT
+                Case RET_PCX_ERR_BUSY_TIMEOUT
                     RetMsg.BackColor = System.Drawing.ColorTranslator.FromOle(RGB(255, 0, 0))
                     RetMsg.Text = "BUSY STATUS TIMEOUT ERR"
                     RetVal.BackColor = System.Drawing.ColorTranslator.FromOle(RGB(255, 0, 0))
-                Case PCCTESTLib.RetValues.RetValueBCCERR
+                Case RET_PCX_ERR_BCC_RETRY
                     RetMsg.BackColor = System.Drawing.ColorTranslator.FromOle(RGB(255, 0, 0))
                     RetMsg.Text = "BCC ERR"
                     RetVal.BackColor = System.Drawing.ColorTranslator.FromOle(RGB(255, 0, 0))
-                Case PCCTESTLib.RetValues.RetValueWRITEERR
+                Case RET_PCX_ERR_COMM_WRITE
                     RetMsg.BackColor = System.Drawing.ColorTranslator.FromOle(RGB(255, 0, 0))
                     RetMsg.Text = "COMM WRITE ERR"
                     RetVal.BackColor = System.Drawing.ColorTranslator.FromOle(RGB(255, 0, 0))
-                Case PCCTESTLib.RetValues.RetValueREADERR
+                Case RET_PCX_ERR_COMM_READ
                     RetMsg.BackColor = System.Drawing.ColorTranslator.FromOle(RGB(255, 0, 0))
                     RetMsg.Text = "COMM READ ERR"
                     RetVal.BackColor = System.Drawing.ColorTranslator.FromOle(RGB(255, 0, 0))
-                Case PCCTESTLib.RetValues.RetValueASYNCERR
+                Case RET_PCX_ERR_BUSY
                     RetMsg.BackColor = System.Drawing.ColorTranslator.FromOle(RGB(255, 0, 0))
                     RetMsg.Text = "非同期処理実行中！"
                     RetVal.BackColor = System.Drawing.ColorTranslator.FromOle(RGB(255, 0, 0))

@@ -154,8 +154,8 @@ Partial Friend Class MainForm
 
         RetVal.Text = ""
         RetMsg.Text = ""
-        RetVal.BackColor = System.Drawing.ColorTranslator.FromOle(vbWhite)
-        RetMsg.BackColor = System.Drawing.ColorTranslator.FromOle(vbWhite)
+        RetVal.BackColor = System.Drawing.ColorTranslator.FromOle(&HFFFFFF)
+        RetMsg.BackColor = System.Drawing.ColorTranslator.FromOle(&HFFFFFF)
     End Sub
     '///////////////////////////////////////////////////////////////////////////////
     '
