@@ -68,7 +68,7 @@ Partial Friend Class MainForm
 		Me._chEventMask_9.Size = New System.Drawing.Size(137, 14)
 		Me._chEventMask_9.TabIndex = 127
 		Me._chEventMask_9.Text = "EVT_PCX_ERR_OVERRUN"
-		Me.ToolTip1.SetToolTip(Me._chEventMask_9, "オーバーランエラーが発生した。" & VB.ChrW(13) & VB.ChrW(10) & "[0x00000200]")
+		Me.ToolTip1.SetToolTip(Me._chEventMask_9, "オーバーランエラーが発生した。" & VB.ChrW(13) & VB.ChrW(10) & "[0x00000400]")
 		Me._chEventMask_8.BackColor = System.Drawing.SystemColors.Control
 		Me._chEventMask_8.Cursor = System.Windows.Forms.Cursors.Default
 		Me._chEventMask_8.Font = New System.Drawing.Font("Arial", 6.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))

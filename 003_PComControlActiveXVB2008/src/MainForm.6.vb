@@ -239,7 +239,7 @@ Partial Friend Class MainForm
         End If
         eventArgs.Cancel = Cancel
     End Sub
-    Private Sub LbCancelFlag_Change()
+    Private Sub LbCancelFlag_Change() Handles LbCancelFlag.TextChanged
         With LbCancelFlag
             If .Text = "True" Then
                 ' OLE colors are &HBBGGRR, so &H8080FF is a light red. The comparison relies on

@@ -832,7 +832,7 @@ Partial Class MainForm
         Me._chEventMask_9.Size = New System.Drawing.Size(137, 14)
         Me._chEventMask_9.TabIndex = 127
         Me._chEventMask_9.Text = "EVT_PCX_ERR_OVERRUN"
-        Me.ToolTip1.SetToolTip(Me._chEventMask_9, "オーバーランエラーが発生した。" & vbCrLf & "[0x00000200]")
+        Me.ToolTip1.SetToolTip(Me._chEventMask_9, "オーバーランエラーが発生した。" & vbCrLf & "[0x00000400]")
         '
         '_chEventMask_8
         '

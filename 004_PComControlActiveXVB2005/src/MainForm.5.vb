@@ -469,7 +469,7 @@ Partial Friend Class MainForm
     End Sub
 
 	'
-    Private Sub LbCancelFlag_Change()
+    Private Sub LbCancelFlag_Change() Handles LbCancelFlag.TextChanged
         With LbCancelFlag
             If .Text = "True" Then
                 ' OLE colors keep blue in the high byte, so &H8080FF is red 255, green 128, blue

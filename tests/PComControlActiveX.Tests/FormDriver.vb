@@ -1,12 +1,24 @@
 ''' <summary>
-''' Drives a program's real MainForm as a user would: shows it, clicks its buttons and lets
-''' window messages flow between the steps. Program 2008 is 003, program 2005 is 004; the two
-''' forms have the same controls, so the tests reach them late bound.
+''' Drives a program's real MainForm as a user would: shows it, clicks its buttons, answers its
+''' message boxes and lets window messages flow between the steps. Program 2008 is 003, program
+''' 2005 is 004; the two forms have the same controls, so the tests reach them late bound.
 ''' </summary>
 Friend Module FormDriver
 
+    ''' <summary>
+    ''' The texts of the message boxes the form showed, each answered OK at once.
+    ''' </summary>
+    Public ReadOnly MessageBoxes As New List(Of String)
+
+    Private Answerer As Timer
+
     Public Function Open(ByVal Program As Integer) As Object
         Dim Form As Object
+        MessageBoxes.Clear()
+        Answerer = New Timer()
+        Answerer.Interval = 10
+        AddHandler Answerer.Tick, AddressOf AnswerMessageBoxes
+        Answerer.Start()
         If Program = 2008 Then
             Form = New PComControlActiveX_VB2008.MainForm()
         Else
@@ -21,6 +33,18 @@ Friend Module FormDriver
         Form.Close()
         Form.Dispose()
         Pump()
+        Answerer.Dispose()
+    End Sub
+
+    Private Sub AnswerMessageBoxes(ByVal sender As Object, ByVal e As EventArgs)
+        Dim Boxes As New List(Of Form)
+        For Each Open As Form In Application.OpenForms
+            If Open.GetType().Name = "MessageBoxForm" Then Boxes.Add(Open)
+        Next
+        For Each Box As Form In Boxes
+            MessageBoxes.Add(CStr(Box.GetType().GetField("msgbox_text", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).GetValue(Box)))
+            Box.Close()
+        Next
     End Sub
 
     ''' <summary>
@@ -34,8 +58,28 @@ Friend Module FormDriver
         Loop While Watch.ElapsedMilliseconds < Milliseconds
     End Sub
 
-    Public Sub Click(ByVal Button As Button)
+    ''' <summary>
+    ''' Brings the button's tab to the front, as a user must, and clicks it.
+    ''' </summary>
+    Public Sub Click(ByVal Button As Button, Optional ByVal Milliseconds As Integer = 30)
+        Dim Parent As Control = Button.Parent
+        Do Until Parent Is Nothing
+            If TypeOf Parent Is TabPage Then CType(Parent.Parent, TabControl).SelectedTab = Parent
+            Parent = Parent.Parent
+        Loop
+        Assert.True(Button.CanSelect, Button.Name & " cannot be clicked")
         Button.PerformClick()
+        Pump(Milliseconds)
+    End Sub
+
+    ''' <summary>
+    ''' Clicks a check box as the mouse does: the box changes state on the click, then the mouse
+    ''' comes up.
+    ''' </summary>
+    Public Sub ClickBox(ByVal Box As CheckBox)
+        Dim Flags As Reflection.BindingFlags = Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance
+        GetType(Control).GetMethod("OnClick", Flags).Invoke(Box, New Object() {EventArgs.Empty})
+        GetType(Control).GetMethod("OnMouseUp", Flags).Invoke(Box, New Object() {New MouseEventArgs(MouseButtons.Left, 1, 5, 5, 0)})
         Pump()
     End Sub
 End Module
