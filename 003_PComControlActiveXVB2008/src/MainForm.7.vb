@@ -260,7 +260,7 @@ Partial Friend Class MainForm
         RetMsgInitialize()
         Dim retCode As Integer
         With PCCAx1
-            ReceiveDataHF.Enabled = False
+            SendDataHFRR.Enabled = False
             .ACKTimer = CInt(ACKTimer.Text)
             LbACKTimer_Click(LbACKTimer, New System.EventArgs())
             .ResponseTimer = CInt(ResponseTimer.Text)
@@ -270,14 +270,14 @@ Partial Friend Class MainForm
             ' This call passes fixed arguments 0 and 1 rather than values from text boxes.
             retCode = .pcxSendDataHFRR(0, 1)
             If ChkCancelTimer.Item(1).CheckState = System.Windows.Forms.CheckState.Checked Then SetCancelTimer()
-            ReceiveDataHF.Enabled = True
+            SendDataHFRR.Enabled = True
             rdhfResReserve.Text = .HFReceiveReserve
             rdhfResResp.Text = .HFReceiveResp
             rdhfResStat.Text = .HFReceiveStat
             rdhfResData.Text = .HFReceiveData
             rdhfResDataLen.Text = CStr(.HFReceiveDataLen)
         End With
-        DisplayResult(retCode, SendDataRR.Text)
+        DisplayResult(retCode, SendDataHFRR.Text)
 
     End Sub
     Private Sub SendDataRead_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles SendDataRead.Click

@@ -161,21 +161,21 @@ Partial Friend Class MainForm
 		Select Case e.lEvent
 			Case EVT_PCX_RXCHAR
 				' The checked OpEVT_RXCHAR_Return button decides the reaction to received data.
-				' Index 0 shows a message, 1 and 2 read data on tab 1, 3 reads a binary report on
-				' tab 2, 4 reads binary data on tab 3. With none checked, nothing else happens.
+				' Index 0 shows a message, 1 and 2 read data on tab 3, 3 reads a binary report on
+				' tab 2, 4 reads binary data on tab 1. With none checked, nothing else happens.
 				If OpEVT_RXCHAR_Return(0).Checked = True Then
                     MsgBox("EVT_PCX_RXCHAR", MsgBoxStyle.OkOnly, "pcxCommEvent")
                 ElseIf OpEVT_RXCHAR_Return(1).Checked = True Then
-                    MainSSTab.SelectedIndex = 1
+                    MainSSTab.SelectedIndex = 3
                     ReceiveData_Click(ReceiveData, New System.EventArgs())
                 ElseIf OpEVT_RXCHAR_Return(2).Checked = True Then
-                    MainSSTab.SelectedIndex = 1
+                    MainSSTab.SelectedIndex = 3
                     ReceiveDataHF_Click(ReceiveDataHF, New System.EventArgs())
                 ElseIf OpEVT_RXCHAR_Return(3).Checked = True Then
                     MainSSTab.SelectedIndex = 2
                     ReceiveBinaryReport_Click(ReceiveBinaryReport, New System.EventArgs())
                 ElseIf OpEVT_RXCHAR_Return(4).Checked = True Then
-                    MainSSTab.SelectedIndex = 3
+                    MainSSTab.SelectedIndex = 1
                     ReceiveBinaryData_Click(ReceiveBinaryData, New System.EventArgs())
                 End If
             Case EVT_PCX_TXEMPTY

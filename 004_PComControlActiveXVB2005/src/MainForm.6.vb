@@ -254,9 +254,8 @@ Partial Friend Class MainForm
         Dim RetVal As Integer
         Call RetMsgInitialize()
         With PCCAx1
-            ' This handler disables and re-enables ReceiveDataHF, not its own button, and its
-            ' results fill the same rdhf fields that ReceiveDataHF uses.
-            ReceiveDataHF.Enabled = False
+            ' Its results fill the same rdhf fields that ReceiveDataHF uses.
+            SendDataHFRR.Enabled = False
             .ACKTimer = ACKTimer.Text
             Call LbACKTimer_Click(LbACKTimer, New System.EventArgs())
             .ResponseTimer = ResponseTimer.Text
@@ -270,14 +269,14 @@ Partial Friend Class MainForm
             If ChkCancelTimer(1).CheckState = CheckState.Checked Then
                 Call SetCancelTimer()
             End If
-            ReceiveDataHF.Enabled = True
+            SendDataHFRR.Enabled = True
             rdhfResReserve.Text = .HFReceiveReserve
             rdhfResResp.Text = .HFReceiveResp
             rdhfResStat.Text = .HFReceiveStat
             rdhfResData.Text = .HFReceiveData
             rdhfResDataLen.Text = .HFReceiveDataLen
         End With
-        Call DisplayResult(RetVal, SendDataRR.Text)
+        Call DisplayResult(RetVal, SendDataHFRR.Text)
     End Sub
     Private Sub SendDataRead_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles SendDataRead.Click
         SendDataRead.Enabled = False

@@ -200,12 +200,12 @@ Partial Friend Class MainForm
                 ElseIf OpEVT_RXCHAR_Return(1).Checked Then  'ReceiveData
                     ' The tab is switched before the button handler runs, so its output is on
                     ' screen.
-                    MainSSTab.SelectedIndex = 1 'FunctionTab
+                    MainSSTab.SelectedIndex = 3 'FunctionTab
                     ' Call “Receive Data” btn.
                     ReceiveData_Click(Me.ReceiveData, New System.EventArgs())
 
                 ElseIf OpEVT_RXCHAR_Return(2).Checked Then  'ReceiveDataHF
-                    MainSSTab.SelectedIndex = 1 'FunctionTab
+                    MainSSTab.SelectedIndex = 3 'FunctionTab
                     ' Call “Receive Data HF”btn.
                     ReceiveDataHF_Click(Me.ReceiveDataHF, New System.EventArgs())
 
@@ -215,7 +215,7 @@ Partial Friend Class MainForm
                     ReceiveBinaryReport_Click(Me.ReceiveBinaryReport, New System.EventArgs())
 
                 ElseIf OpEVT_RXCHAR_Return(4).Checked Then  'ReceiveBinaryData
-                    MainSSTab.SelectedIndex = 3 'DataTab
+                    MainSSTab.SelectedIndex = 1 'DataTab
                     'Call “Receive Binary Data”btn.
                     ReceiveBinaryData_Click(Me.ReceiveBinaryData, New System.EventArgs())
 

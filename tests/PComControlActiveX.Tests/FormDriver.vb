@@ -82,4 +82,27 @@ Friend Module FormDriver
         GetType(Control).GetMethod("OnMouseUp", Flags).Invoke(Box, New Object() {New MouseEventArgs(MouseButtons.Left, 1, 5, 5, 0)})
         Pump()
     End Sub
+
+    ''' <summary>
+    ''' Runs the action once from the message loop after the given time, as a user's later click
+    ''' while a call is still waiting.
+    ''' </summary>
+    Public Sub Later(ByVal Milliseconds As Integer, ByVal Action As Action)
+        Dim Once As New Timer()
+        Once.Interval = Milliseconds
+        AddHandler Once.Tick, Sub()
+                                  Once.Dispose()
+                                  Action()
+                              End Sub
+        Once.Start()
+    End Sub
+
+    ''' <summary>
+    ''' Every text RetVal shows from now on, in order.
+    ''' </summary>
+    Public Function RetValHistory(ByVal Form As Object) As List(Of String)
+        Dim History As New List(Of String)
+        AddHandler CType(Form.RetVal, TextBox).TextChanged, Sub(sender As Object, e As EventArgs) History.Add(CType(sender, TextBox).Text)
+        Return History
+    End Function
 End Module
