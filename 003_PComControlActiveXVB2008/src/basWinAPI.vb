@@ -35,7 +35,7 @@ Module basWinAPI
     Public Declare Function OpenPrinter Lib "winspool.drv" Alias "OpenPrinterA" (ByVal pPrinterName As String, ByRef phPrinter As Integer, ByRef pDefault As IntPtr) As Integer
     Public Declare Function ClosePrinter Lib "winspool.drv" (ByVal hPrinter As Integer) As Integer
 
-    Public Declare Function SHInvokePrinterCommand Lib "Shell32.dll" Alias "SHInvokePrinterCommandA" (ByVal hwnd As Integer, ByVal uAction As Integer, ByRef lpBuf1 As Byte, ByVal lpBuf2 As String, ByVal fModal As Integer) As Integer
+    Public Declare Function SHInvokePrinterCommand Lib "Shell32.dll" Alias "SHInvokePrinterCommandA" (ByVal hwnd As Integer, ByVal uAction As Integer, ByRef lpBuf1 As Byte, <MarshalAs(UnmanagedType.LPStr)> ByVal lpBuf2 As String, ByVal fModal As Integer) As Integer
 
     ''' <summary>
     ''' pOutput is passed by reference as the first element of the caller's buffer. With
