@@ -40,8 +40,28 @@ Public MustInherit Class BaseControlArray
     End Sub
 End Class
 
-Public Class RadioButtonArray
+''' <summary>
+''' A control array of one kind of control, whose default property is the control at an index.
+''' </summary>
+Public Class ControlArray(Of T As Control)
     Inherits BaseControlArray
+
+    Public Sub New(ByVal Container As IContainer)
+        MyBase.New(Container)
+    End Sub
+
+    Default Public ReadOnly Property Item(ByVal Index As Short) As T
+        Get
+            Return BaseGetItem(Index)
+        End Get
+    End Property
+End Class
+
+''' <summary>
+''' Raises CheckedChanged for any of its buttons, with that button as sender.
+''' </summary>
+Public Class RadioButtonArray
+    Inherits ControlArray(Of RadioButton)
 
     Public Event CheckedChanged As EventHandler
 
@@ -49,23 +69,16 @@ Public Class RadioButtonArray
         MyBase.New(Container)
     End Sub
 
-    Default Public ReadOnly Property Item(ByVal Index As Short) As RadioButton
-        Get
-            Return BaseGetItem(Index)
-        End Get
-    End Property
-
     Protected Overrides Sub HookUpControlEvents(ByVal o As Control)
-        AddHandler CType(o, RadioButton).CheckedChanged, AddressOf OnCheckedChanged
-    End Sub
-
-    Private Sub OnCheckedChanged(ByVal sender As Object, ByVal e As EventArgs)
-        RaiseEvent CheckedChanged(sender, e)
+        AddHandler CType(o, RadioButton).CheckedChanged, Sub(sender As Object, e As EventArgs) RaiseEvent CheckedChanged(sender, e)
     End Sub
 End Class
 
+''' <summary>
+''' Raises CheckedChanged for any of its boxes, with that box as sender.
+''' </summary>
 Public Class CheckBoxArray
-    Inherits BaseControlArray
+    Inherits ControlArray(Of CheckBox)
 
     Public Event CheckedChanged As EventHandler
 
@@ -73,45 +86,23 @@ Public Class CheckBoxArray
         MyBase.New(Container)
     End Sub
 
-    Default Public ReadOnly Property Item(ByVal Index As Short) As CheckBox
-        Get
-            Return BaseGetItem(Index)
-        End Get
-    End Property
-
     Protected Overrides Sub HookUpControlEvents(ByVal o As Control)
-        AddHandler CType(o, CheckBox).CheckedChanged, AddressOf OnCheckedChanged
-    End Sub
-
-    Private Sub OnCheckedChanged(ByVal sender As Object, ByVal e As EventArgs)
-        RaiseEvent CheckedChanged(sender, e)
+        AddHandler CType(o, CheckBox).CheckedChanged, Sub(sender As Object, e As EventArgs) RaiseEvent CheckedChanged(sender, e)
     End Sub
 End Class
 
 Public Class LabelArray
-    Inherits BaseControlArray
+    Inherits ControlArray(Of Label)
 
     Public Sub New(ByVal Container As IContainer)
         MyBase.New(Container)
     End Sub
-
-    Default Public ReadOnly Property Item(ByVal Index As Short) As Label
-        Get
-            Return BaseGetItem(Index)
-        End Get
-    End Property
 End Class
 
 Public Class GroupBoxArray
-    Inherits BaseControlArray
+    Inherits ControlArray(Of GroupBox)
 
     Public Sub New(ByVal Container As IContainer)
         MyBase.New(Container)
     End Sub
-
-    Default Public ReadOnly Property Item(ByVal Index As Short) As GroupBox
-        Get
-            Return BaseGetItem(Index)
-        End Get
-    End Property
 End Class

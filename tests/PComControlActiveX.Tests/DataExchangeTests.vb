@@ -394,11 +394,7 @@ Public Class DataExchangeTests
     Public Sub RxcharOptionsReceiveWhatASendLeft(ByVal Program As Integer)
         Dim Form As Object = OpenWithPort(Program, "200")
         Try
-            For Box As Integer = 0 To 10
-                Form.chEventMask(Box).Checked = (Box = 0)
-            Next
-            Form.chkEventMask(0).Checked = True
-            FormDriver.Click(Form.EventMask)
+            FormDriver.SetEventMask(Form, 0)
             Form.TxtSendDataWR.Text = "1B41"
             Form.rdResponseMode.Text = "0"
             Form.rdhfResponseMode.Text = "0"
@@ -432,11 +428,7 @@ Public Class DataExchangeTests
     Public Sub TxemptyShowsItsMessage(ByVal Program As Integer)
         Dim Form As Object = OpenWithPort(Program, "200")
         Try
-            For Box As Integer = 0 To 10
-                Form.chEventMask(Box).Checked = (Box = 1)
-            Next
-            Form.chkEventMask(0).Checked = True
-            FormDriver.Click(Form.EventMask)
+            FormDriver.SetEventMask(Form, 1)
             Form.sdACKCheck.Text = "1"
             Form.TxtSendDataWR.Text = "AB"
             FormDriver.Click(Form.SendData, 100)

@@ -84,6 +84,17 @@ Friend Module FormDriver
     End Sub
 
     ''' <summary>
+    ''' Checks only the given EventMask boxes and sets the mask with the EventMask button.
+    ''' </summary>
+    Public Sub SetEventMask(ByVal Form As Object, ByVal ParamArray Boxes() As Integer)
+        For Box As Integer = 0 To 10
+            Form.chEventMask(Box).Checked = Array.IndexOf(Boxes, Box) >= 0
+        Next
+        Form.chkEventMask(0).Checked = True
+        Click(Form.EventMask)
+    End Sub
+
+    ''' <summary>
     ''' Runs the action once from the message loop after the given time, as a user's later click
     ''' while a call is still waiting.
     ''' </summary>

@@ -118,11 +118,7 @@ Public Class PortAndPropertyTests
     Public Sub EventMaskIsSetReadAndReleased(ByVal Program As Integer)
         Dim Form As Object = FormDriver.Open(Program)
         Try
-            For Box As Integer = 0 To 10
-                Form.chEventMask(Box).Checked = (Box = 0 Or Box = 2 Or Box = 7)
-            Next
-            Form.chkEventMask(0).Checked = True
-            FormDriver.Click(Form.EventMask)
+            FormDriver.SetEventMask(Form, 0, 2, 7)
             Form.chkEventMask(1).Checked = True
             FormDriver.Click(Form.EventMask)
             Assert.Equal("x105", Form.LbEventMaskRD.Text)
@@ -146,12 +142,8 @@ Public Class PortAndPropertyTests
         Dim Form As Object = FormDriver.Open(Program)
         Try
             Dim Bits() As Integer = {1, 2, 4, 8, 16, 32, 64, 256, 512, 1024, 2048}
-            Form.chkEventMask(0).Checked = True
             For Box As Integer = 0 To 10
-                For Other As Integer = 0 To 10
-                    Form.chEventMask(Other).Checked = (Other = Box)
-                Next
-                FormDriver.Click(Form.EventMask, 0)
+                FormDriver.SetEventMask(Form, Box)
                 Assert.Equal(Bits(Box), Form.PCCAx1.EventMask)
                 Assert.EndsWith(String.Format("[0x{0:X8}]", Bits(Box)), CStr(Form.ToolTip1.GetToolTip(Form.chEventMask(Box))))
             Next
@@ -173,11 +165,7 @@ Public Class PortAndPropertyTests
     Public Sub DsrAndBreakEventsCloseThePort(ByVal Program As Integer)
         Dim Form As Object = FormDriver.Open(Program)
         Try
-            For Box As Integer = 0 To 10
-                Form.chEventMask(Box).Checked = (Box = 4 Or Box = 6)
-            Next
-            Form.chkEventMask(0).Checked = True
-            FormDriver.Click(Form.EventMask)
+            FormDriver.SetEventMask(Form, 4, 6)
             FormDriver.Click(Form.OpenPort)
             FormDriver.ClickBox(Form.ChkDTRLineControl)
             FormDriver.Pump(100)
