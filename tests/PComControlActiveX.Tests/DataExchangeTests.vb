@@ -6,10 +6,6 @@ Public Class DataExchangeTests
 
     Private Shared ReadOnly BadFrame As String = ChrW(2) & "AB" & ChrW(3) & "X"
 
-    Private Shared Function Result(ByVal Form As Object) As String()
-        Return New String() {Form.RetVal.Text, Form.RetMsg.Text}
-    End Function
-
     Private Shared Function OpenWithPort(ByVal Program As Integer, ByVal Timer As String) As Object
         Dim Form As Object = FormDriver.Open(Program)
         FormDriver.Click(Form.OpenPort)
@@ -38,10 +34,10 @@ Public Class DataExchangeTests
             Form.TxtSendDataWR.Text = "AB"
             Form.sdACKCheck.Text = "1"
             FormDriver.Click(Form.SendData)
-            Assert.Equal({"2", "ACK"}, Result(Form))
+            Assert.Equal({"2", "ACK"}, FormDriver.Result(Form))
             Form.sdACKCheck.Text = "0"
             FormDriver.Click(Form.SendData)
-            Assert.Equal({"0", "OK"}, Result(Form))
+            Assert.Equal({"0", "OK"}, FormDriver.Result(Form))
 
             Form.LogFlagText.Text = "1"
             Form.LogFileFolderText.Text = Folder
@@ -52,7 +48,7 @@ Public Class DataExchangeTests
             Form.sdRetryCount.Text = "2"
             Form.sdStxEtxBcc.Text = "0"
             FormDriver.Click(Form.SendData)
-            Assert.Equal({"120", "BCC ERR"}, Result(Form))
+            Assert.Equal({"120", "BCC ERR"}, FormDriver.Result(Form))
             Assert.Equal(3, Array.FindAll(IO.File.ReadAllLines(IO.Path.Combine(Folder, "PCCAx.log")), Function(Line) Line.StartsWith(">")).Length)
 
             Form.TxtSendDataWR.Text = "AB"
@@ -61,14 +57,14 @@ Public Class DataExchangeTests
             Form.OpComSet(0).Checked = True
             FormDriver.ClickBox(Form.ChkDTRLineControl)
             FormDriver.Click(Form.SendData)
-            Assert.Equal({"112", "DSR ERR"}, Result(Form))
+            Assert.Equal({"112", "DSR ERR"}, FormDriver.Result(Form))
 
             FormDriver.ClickBox(Form.ChkDTRLineControl)
             Form.OpComSet(1).Checked = True
             Form.TxtTXBufferSize.Text = "4"
             Form.OpComSet(0).Checked = True
             FormDriver.Click(Form.SendData)
-            Assert.Equal({"130", "OTHER ERR"}, Result(Form))
+            Assert.Equal({"130", "OTHER ERR"}, FormDriver.Result(Form))
         Finally
             FormDriver.Close(Form)
         End Try
@@ -83,17 +79,17 @@ Public Class DataExchangeTests
             Form.rdACKResponse.Text = "1"
             Form.rdStxEtxBcc.Text = "1"
             FormDriver.Click(Form.ReceiveData)
-            Assert.Equal({"10", "RESPONSE"}, Result(Form))
+            Assert.Equal({"10", "RESPONSE"}, FormDriver.Result(Form))
             Assert.Equal({"00AB", "5"}, New String() {Form.TxtReceiveData.Text.Substring(1), Form.TxtReceiveDataLen.Text})
 
             SendLeavingTheAnswer(Form, "CD", "0")
             Form.rdStxEtxBcc.Text = "0"
             FormDriver.Click(Form.ReceiveData)
-            Assert.Equal({"10", "RESPONSE"}, Result(Form))
+            Assert.Equal({"10", "RESPONSE"}, FormDriver.Result(Form))
             Assert.Equal("00CD", Form.TxtReceiveData.Text.Substring(1))
 
             FormDriver.Click(Form.ReceiveData)
-            Assert.Equal({"110", "RES TIMEOUT"}, Result(Form))
+            Assert.Equal({"110", "RES TIMEOUT"}, FormDriver.Result(Form))
         Finally
             FormDriver.Close(Form)
         End Try
@@ -107,7 +103,7 @@ Public Class DataExchangeTests
             Form.sdrrResponseMode.Text = "0"
             Form.sdrrRetryCount.Text = "3"
             FormDriver.Click(Form.SendDataRR)
-            Assert.Equal({"10", "RESPONSE"}, Result(Form))
+            Assert.Equal({"10", "RESPONSE"}, FormDriver.Result(Form))
             Assert.Equal({"00XYZ", "6"}, New String() {Form.TxtReceiveData.Text.Substring(1), Form.TxtReceiveDataLen.Text})
         Finally
             FormDriver.Close(Form)
@@ -126,12 +122,12 @@ Public Class DataExchangeTests
             Form.rrRecMode.Text = "0"
             Form.rrTimeOut.Text = "0"
             FormDriver.Click(Form.SendCommand)
-            Assert.Equal({"2", "ACK"}, Result(Form))
+            Assert.Equal({"2", "ACK"}, FormDriver.Result(Form))
             Assert.Equal("", Form.TxtResDATA.Text)
 
             Form.OpSendCommand(1).Checked = True
             FormDriver.Click(Form.SendCommand)
-            Assert.Equal({"2", "ACK"}, Result(Form))
+            Assert.Equal({"2", "ACK"}, FormDriver.Result(Form))
             Assert.Equal({"0", "0", "0", "ST"}, New String() {Form.TxtCOMSTS.Text, Form.TxtSEN.Text, Form.TxtERR.Text, Form.TxtResDATA.Text})
         Finally
             FormDriver.Close(Form)
@@ -146,27 +142,27 @@ Public Class DataExchangeTests
             Form.scrrRecMode.Text = "0"
             Form.scrrBusyTimeOut.Text = "0"
             FormDriver.Click(Form.SendCommandRR)
-            Assert.Equal({"11", "READY"}, Result(Form))
+            Assert.Equal({"11", "READY"}, FormDriver.Result(Form))
             Assert.Equal({"0", "0", "0", "ST"}, New String() {Form.TxtCOMSTS.Text, Form.TxtSEN.Text, Form.TxtERR.Text, Form.TxtResDATA.Text})
 
             Form.TxtSendDataWR.Text = "ABCDEFGH"
             FormDriver.Click(Form.SendDataRR)
             Form.TxtSendDataWR.Text = "ST"
             FormDriver.Click(Form.SendCommandRR)
-            Assert.Equal({"12", "BUSY"}, Result(Form))
+            Assert.Equal({"12", "BUSY"}, FormDriver.Result(Form))
             Assert.Equal("1", Form.TxtCOMSTS.Text)
             Form.scrrBusyTimeOut.Text = "100"
             FormDriver.Click(Form.SendCommandRR)
-            Assert.Equal({"113", "BUSY STATUS TIMEOUT ERR"}, Result(Form))
+            Assert.Equal({"113", "BUSY STATUS TIMEOUT ERR"}, FormDriver.Result(Form))
             Form.scrrBusyTimeOut.Text = "3000"
             FormDriver.Click(Form.SendCommandRR)
-            Assert.Equal({"11", "READY"}, Result(Form))
+            Assert.Equal({"11", "READY"}, FormDriver.Result(Form))
 
             FormDriver.Click(Form.SendCommand)
             Form.rrRecMode.Text = "0"
             Form.rrTimeOut.Text = "0"
             FormDriver.Click(Form.ReceiveResponse)
-            Assert.Equal({"11", "READY"}, Result(Form))
+            Assert.Equal({"11", "READY"}, FormDriver.Result(Form))
         Finally
             FormDriver.Close(Form)
         End Try
@@ -178,7 +174,7 @@ Public Class DataExchangeTests
         Try
             Form.TxtSendDataWR.Text = "HF"
             FormDriver.Click(Form.SendDataHFRR)
-            Assert.Equal({"10", "RESPONSE"}, Result(Form))
+            Assert.Equal({"10", "RESPONSE"}, FormDriver.Result(Form))
             Assert.Contains(Form.SendDataHFRR.Text, Form.LbRetValue.Text)
             Assert.Equal({"ACK", "00", "HF", "2"}, New String() {Form.rdhfResResp.Text, Form.rdhfResReserve.Text, Form.rdhfResData.Text, Form.rdhfResDataLen.Text})
 
@@ -186,12 +182,12 @@ Public Class DataExchangeTests
             Form.rdhfResponseMode.Text = "0"
             Form.rdhfACKJudge.Text = "1"
             FormDriver.Click(Form.ReceiveDataHF)
-            Assert.Equal({"10", "RESPONSE"}, Result(Form))
+            Assert.Equal({"10", "RESPONSE"}, FormDriver.Result(Form))
             Assert.Equal("GH", Form.rdhfResData.Text)
 
             SendLeavingTheAnswer(Form, BadFrame, "0")
             FormDriver.Click(Form.ReceiveDataHF)
-            Assert.Equal({"3", "NAK"}, Result(Form))
+            Assert.Equal({"3", "NAK"}, FormDriver.Result(Form))
             Assert.Equal("NAK", Form.rdhfResResp.Text)
         Finally
             FormDriver.Close(Form)
@@ -211,7 +207,7 @@ Public Class DataExchangeTests
                 SendLeavingTheAnswer(Form, "AB", "1")
                 Form.CmbComBufferClear.SelectedIndex = Entry
                 FormDriver.Click(Form.ComBufferClear)
-                Assert.Equal({"0", "OK"}, Result(Form))
+                Assert.Equal({"0", "OK"}, FormDriver.Result(Form))
                 FormDriver.Click(Form.ReceiveData)
                 Assert.Equal(Expected(Entry), Form.RetVal.Text)
             Next
@@ -238,29 +234,29 @@ Public Class DataExchangeTests
             Form.TxtSendDataWR.Text = "1B41"
             Form.sbcRetryCount.Text = "3"
             FormDriver.Click(Form.SendBinaryCommand)
-            Assert.Equal({"2", "ACK"}, Result(Form))
+            Assert.Equal({"2", "ACK"}, FormDriver.Result(Form))
             Form.rbrReceiveResponse.Text = "0"
             FormDriver.Click(Form.ReceiveBinaryReport)
-            Assert.Equal({"10", "RESPONSE"}, Result(Form))
+            Assert.Equal({"10", "RESPONSE"}, FormDriver.Result(Form))
             Assert.EndsWith("30301B41", CStr(Form.TxtReceiveData.Text))
             Assert.Equal("5", Form.TxtReceiveDataLen.Text)
 
             Form.sbcrrReceiveResponse.Text = "0"
             Form.TxtReceiveData.Text = ""
             FormDriver.Click(Form.SendBinaryCommandRR)
-            Assert.Equal({"10", "RESPONSE"}, Result(Form))
+            Assert.Equal({"10", "RESPONSE"}, FormDriver.Result(Form))
             Assert.EndsWith("30301B41", CStr(Form.TxtReceiveData.Text))
 
             FormDriver.Click(Form.SendBinaryData)
-            Assert.Equal({"0", "OK"}, Result(Form))
+            Assert.Equal({"0", "OK"}, FormDriver.Result(Form))
             FormDriver.Click(Form.ReceiveBinaryData)
-            Assert.Equal({"10", "RESPONSE"}, Result(Form))
+            Assert.Equal({"10", "RESPONSE"}, FormDriver.Result(Form))
             Assert.StartsWith("06", CStr(Form.TxtReceiveData.Text))
             Assert.EndsWith("30301B41", CStr(Form.TxtReceiveData.Text))
 
             Form.TxtSendDataWR.Text = "XYZ"
             FormDriver.Click(Form.SendBinaryData)
-            Assert.Equal({"100", "PARAM ERR"}, Result(Form))
+            Assert.Equal({"100", "PARAM ERR"}, FormDriver.Result(Form))
         Finally
             FormDriver.Close(Form)
         End Try
@@ -345,7 +341,7 @@ Public Class DataExchangeTests
                 Form.OpCancelFlag(0).Checked = True
                 FormDriver.Later(100, Sub() Cancel.PerformClick())
                 FormDriver.Click(Waits(Row, 0))
-                Assert.Equal({"20", "CANCELED"}, Result(Form))
+                Assert.Equal({"20", "CANCELED"}, FormDriver.Result(Form))
                 Assert.True(Form.OpCancelFlag(1).Checked)
                 Assert.Equal("False", Form.LbCancelFlag.Text)
             Next
@@ -354,7 +350,7 @@ Public Class DataExchangeTests
             Form.CbCancelFlag.SelectedIndex = 0
             FormDriver.Click(Form.CancelFlag)
             FormDriver.Click(Form.ReceiveData)
-            Assert.Equal({"20", "CANCELED"}, Result(Form))
+            Assert.Equal({"20", "CANCELED"}, FormDriver.Result(Form))
         Finally
             FormDriver.Close(Form)
         End Try
@@ -371,12 +367,12 @@ Public Class DataExchangeTests
             Form.TxtCancelTimer.Text = "100"
             Form.ChkCancelTimer(0).Checked = True
             FormDriver.Click(Form.ReceiveData)
-            Assert.Equal({"20", "CANCELED"}, Result(Form))
+            Assert.Equal({"20", "CANCELED"}, FormDriver.Result(Form))
 
             Form.ChkCancelTimer(0).Checked = False
             Form.ChkCancelTimer(1).Checked = True
             FormDriver.Click(Form.ReceiveData, 0)
-            Assert.Equal({"110", "RES TIMEOUT"}, Result(Form))
+            Assert.Equal({"110", "RES TIMEOUT"}, FormDriver.Result(Form))
             Assert.Equal("False", Form.LbCancelFlag.Text)
             FormDriver.Pump(300)
             Assert.Equal("True", Form.LbCancelFlag.Text)
@@ -415,7 +411,7 @@ Public Class DataExchangeTests
                     Assert.Equal({"EVT_PCX_RXCHAR"}, FormDriver.MessageBoxes)
                     FormDriver.Click(Form.ComBufferClear)
                 Else
-                    Assert.Equal({"10", "RESPONSE"}, Result(Form))
+                    Assert.Equal({"10", "RESPONSE"}, FormDriver.Result(Form))
                     Assert.Contains("1B41", CStr(Filled(Choice).Text))
                 End If
             Next

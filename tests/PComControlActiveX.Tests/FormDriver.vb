@@ -84,6 +84,13 @@ Friend Module FormDriver
     End Sub
 
     ''' <summary>
+    ''' What the form shows for the last call: RetVal's code and RetMsg's message.
+    ''' </summary>
+    Public Function Result(ByVal Form As Object) As String()
+        Return New String() {Form.RetVal.Text, Form.RetMsg.Text}
+    End Function
+
+    ''' <summary>
     ''' Checks only the given EventMask boxes and sets the mask with the EventMask button.
     ''' </summary>
     Public Sub SetEventMask(ByVal Form As Object, ByVal ParamArray Boxes() As Integer)

@@ -58,29 +58,29 @@ Public Class PortAndPropertyTests
         Dim Form As Object = FormDriver.Open(Program)
         Try
             FormDriver.Click(Form.OpenPort)
-            Assert.Equal(New String() {"0", "OK"}, New String() {Form.RetVal.Text, Form.RetMsg.Text})
+            Assert.Equal(New String() {"0", "OK"}, FormDriver.Result(Form))
             FormDriver.Click(Form.Claimed)
             Assert.Equal("Port:1 = True", Form.LbClaimed.Text)
             FormDriver.Click(Form.OpenPort)
-            Assert.Equal(New String() {"101", "PORT ERR"}, New String() {Form.RetVal.Text, Form.RetMsg.Text})
+            Assert.Equal(New String() {"101", "PORT ERR"}, FormDriver.Result(Form))
             FormDriver.Click(Form.ClosePort)
-            Assert.Equal(New String() {"0", "OK"}, New String() {Form.RetVal.Text, Form.RetMsg.Text})
+            Assert.Equal(New String() {"0", "OK"}, FormDriver.Result(Form))
             FormDriver.Click(Form.ClosePort)
-            Assert.Equal(New String() {"101", "PORT ERR"}, New String() {Form.RetVal.Text, Form.RetMsg.Text})
+            Assert.Equal(New String() {"101", "PORT ERR"}, FormDriver.Result(Form))
             FormDriver.Click(Form.Claimed)
             Assert.Equal("Port:1 = False", Form.LbClaimed.Text)
 
             Form.CmbPortNo.Text = "2"
             Form.OpComSet(0).Checked = True
             FormDriver.Click(Form.OpenPort)
-            Assert.Equal(New String() {"101", "PORT ERR"}, New String() {Form.RetVal.Text, Form.RetMsg.Text})
+            Assert.Equal(New String() {"101", "PORT ERR"}, FormDriver.Result(Form))
 
             Form.OpComSet(1).Checked = True
             Form.CmbPortNo.Text = "1"
             Form.TxtTXBufferSize.Text = "0"
             Form.OpComSet(0).Checked = True
             FormDriver.Click(Form.OpenPort)
-            Assert.Equal(New String() {"100", "PARAM ERR"}, New String() {Form.RetVal.Text, Form.RetMsg.Text})
+            Assert.Equal(New String() {"100", "PARAM ERR"}, FormDriver.Result(Form))
         Finally
             FormDriver.Close(Form)
         End Try

@@ -121,20 +121,20 @@ Public Class PrinterTests
         Dim Form As Object = FormDriver.Open(Program)
         Try
             FormDriver.Click(Form.PrintJobClear)
-            Assert.Equal({"100", "PARAM ERR"}, New String() {Form.RetVal.Text, Form.RetMsg.Text})
+            Assert.Equal({"100", "PARAM ERR"}, FormDriver.Result(Form))
 
             Form.cboPriSet.SelectedItem = "Label-Printer"
             Form.OpPrinterDeviceName(0).Checked = True
             FormDriver.Click(Form.cmdPrinterDeviceName)
             FormDriver.Click(Form.PrintJobClear)
-            Assert.Equal({"0", "OK"}, New String() {Form.RetVal.Text, Form.RetMsg.Text})
+            Assert.Equal({"0", "OK"}, FormDriver.Result(Form))
             Assert.Equal("", Run("lpstat", "-o Label-Printer"))
 
             Form.cboPriSet.Text = "No-Such-Printer"
             Form.OpPrinterDeviceName(0).Checked = True
             FormDriver.Click(Form.cmdPrinterDeviceName)
             FormDriver.Click(Form.PrintJobClear)
-            Assert.Equal({"101", "PORT ERR"}, New String() {Form.RetVal.Text, Form.RetMsg.Text})
+            Assert.Equal({"101", "PORT ERR"}, FormDriver.Result(Form))
         Finally
             FormDriver.Close(Form)
         End Try
