@@ -177,9 +177,9 @@ Partial Friend Class MainForm
         End If
     End Sub
     Private Sub cmdPriProperty_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles cmdPriProperty.Click
-        ' Encoding.Default gives the system ANSI code-page bytes of the name. An empty name gives
-        ' an empty array, so Pri(0) does not exist.
-        Dim Pri() As Byte = System.Text.Encoding.Default.GetBytes(cboPriSet.Text)
+        ' Encoding.Default gives the system ANSI code-page bytes of the name, ended by a null byte,
+        ' so even an empty name gives Pri(0).
+        Dim Pri() As Byte = System.Text.Encoding.Default.GetBytes(cboPriSet.Text & vbNullChar)
         Call SHInvokePrinterCommand(Me.Handle.ToInt32(), PRINTACTION_ENUM.PRINTACTION_PROPERTIES, Pri(0), Nothing, 1)
     End Sub
     Private Sub ComBufferClear_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles ComBufferClear.Click

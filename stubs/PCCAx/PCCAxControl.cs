@@ -1,6 +1,6 @@
 // Stand-in for the ActiveX control (the .ocx behind CLSID 8CD60D34-3E71-4CFC-A0D3-25F50B48073F),
 // which is not to be had here. It does the control's own work on an in-memory line to the
-// stand-in Printer, as ../shared/PCCAx-stand-in.md describes. AxPCCAx finds it by its Guid.
+// stand-in Printer. AxPCCAx finds it by its Guid.
 namespace PCCAx
 {
     using System;

@@ -1,5 +1,5 @@
 // Stand-in for the serial printer on port 1, at the other end of the stand-in control's line.
-// It answers every block the control writes, as ../shared/PCCAx-stand-in.md describes.
+// It answers every block the control writes.
 namespace PCCAx
 {
     using System;

@@ -66,27 +66,46 @@ Public Class PrinterTests
     End Sub
 
     ''' <summary>
+    ''' Clicks the button and returns what the program and its children wrote meanwhile to
+    ''' standard output and standard error.
+    ''' </summary>
+    Private Shared Function ClickCapturingOutput(ByVal Button As Button) As String
+        Dim Captured As String = IO.Path.GetTempFileName()
+        Try
+            Using Capture As New IO.FileStream(Captured, IO.FileMode.Create)
+                Dim Saved() As Integer = {dup(1), dup(2)}
+                dup2(Capture.SafeFileHandle.DangerousGetHandle().ToInt32(), 1)
+                dup2(Capture.SafeFileHandle.DangerousGetHandle().ToInt32(), 2)
+                Try
+                    FormDriver.Click(Button)
+                Finally
+                    dup2(Saved(0), 1)
+                    dup2(Saved(1), 2)
+                End Try
+            End Using
+            Return IO.File.ReadAllText(Captured)
+        Finally
+            IO.File.Delete(Captured)
+        End Try
+    End Function
+
+    ''' <summary>
     ''' The properties of the chosen printer, as the shell stand-in writes them to standard output.
+    ''' A name that is no printer, or no name, reaches the shell exactly as typed, and the program
+    ''' goes on.
     ''' </summary>
     <Theory, InlineData(2008), InlineData(2005)>
     Public Sub PrinterPropertyShowsTheChosenPrintersOptions(ByVal Program As Integer)
         Dim Form As Object = FormDriver.Open(Program)
-        Dim Captured As String = IO.Path.GetTempFileName()
         Try
             Form.cboPriSet.SelectedItem = "Label-Printer"
-            Using Capture As New IO.FileStream(Captured, IO.FileMode.Create)
-                Dim Saved As Integer = dup(1)
-                dup2(Capture.SafeFileHandle.DangerousGetHandle().ToInt32(), 1)
-                Try
-                    FormDriver.Click(Form.cmdPriProperty)
-                Finally
-                    dup2(Saved, 1)
-                End Try
-            End Using
-            Assert.Contains("cupsDarkness", IO.File.ReadAllText(Captured))
+            Assert.Contains("cupsDarkness", ClickCapturingOutput(Form.cmdPriProperty))
+            Form.cboPriSet.Text = "ABCDEFGH"
+            Assert.Contains("Unable to get PPD file for ABCDEFGH: ", ClickCapturingOutput(Form.cmdPriProperty))
+            Form.cboPriSet.Text = ""
+            Assert.Contains("Unable to get PPD file for : ", ClickCapturingOutput(Form.cmdPriProperty))
         Finally
             FormDriver.Close(Form)
-            IO.File.Delete(Captured)
         End Try
     End Sub
 
