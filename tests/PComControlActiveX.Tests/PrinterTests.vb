@@ -8,6 +8,7 @@ Public Class PrinterTests
 
     Private Declare Function dup Lib "libc" (ByVal fd As Integer) As Integer
     Private Declare Function dup2 Lib "libc" (ByVal oldfd As Integer, ByVal newfd As Integer) As Integer
+    Private Declare Function close Lib "libc" (ByVal fd As Integer) As Integer
 
     Private Shared Function PaperNames(ByVal Printer As String) As List(Of String)
         Dim Settings As New PrinterSettings()
@@ -73,14 +74,17 @@ Public Class PrinterTests
         Dim Captured As String = IO.Path.GetTempFileName()
         Try
             Using Capture As New IO.FileStream(Captured, IO.FileMode.Create)
+                Dim Handle As Integer = Capture.SafeFileHandle.DangerousGetHandle().ToInt32()
                 Dim Saved() As Integer = {dup(1), dup(2)}
-                dup2(Capture.SafeFileHandle.DangerousGetHandle().ToInt32(), 1)
-                dup2(Capture.SafeFileHandle.DangerousGetHandle().ToInt32(), 2)
+                dup2(Handle, 1)
+                dup2(Handle, 2)
                 Try
                     FormDriver.Click(Button)
                 Finally
                     dup2(Saved(0), 1)
                     dup2(Saved(1), 2)
+                    close(Saved(0))
+                    close(Saved(1))
                 End Try
             End Using
             Return IO.File.ReadAllText(Captured)
