@@ -137,18 +137,19 @@ Partial Friend Class MainForm
 	
 	''' <summary>
 	''' Val gives 0 for empty or non-numeric text, and a Windows Forms Timer rejects an interval
-	''' below 1 millisecond.
+	''' below 1 millisecond, so such a value leaves the timer off, as 0 did for a VB6 Timer.
 	''' </summary>
 	Public Sub SetCancelTimer()
 		'Setting Cancel Timer.
+		If CInt(Val(TxtCancelTimer.Text)) < 1 Then Exit Sub
 		CancelTimer.Interval = CInt(Val(TxtCancelTimer.Text))
 		CancelTimer.Enabled = True ' The Beginning of Time.
 	End Sub
 	
 	Private Function NullTrim(ByRef strBuf As String) As String
 		Dim NullPosition As Integer
-        NullPosition = InStr(1, strBuf, Chr(0))
-        NullTrim = Microsoft.VisualBasic.Left(strBuf, NullPosition)
+        NullPosition = InStr(1, strBuf & Chr(0), Chr(0))
+        NullTrim = Microsoft.VisualBasic.Left(strBuf, NullPosition - 1)
     End Function
 	
     Private Sub PCCAx1_pcxCommEvent(ByVal sender As System.Object, ByVal e As AxPCCAXLib._DPCCAxEvents_pcxCommEventEvent) Handles PCCAx1.pcxCommEvent

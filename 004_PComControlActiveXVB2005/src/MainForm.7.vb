@@ -165,12 +165,14 @@ Partial Friend Class MainForm
     Public Sub SetCancelTimer()
 
         ' Val returns 0 for empty or non-numeric text, and a Windows Forms Timer rejects an
-        ' Interval below 1 with ArgumentOutOfRangeException. The value is in milliseconds.
+        ' Interval below 1 with ArgumentOutOfRangeException, so such a value leaves the timer off,
+        ' as 0 did for a VB6 Timer. The value is in milliseconds.
+        If CInt(Val(TxtCancelTimer.Text)) < 1 Then Exit Sub
         CancelTimer.Interval = Val(TxtCancelTimer.Text)
         CancelTimer.Enabled = True
     End Sub
     Private Function NullTrim(ByRef strBuf As String) As String
-        NullTrim = Strings.Left(strBuf, InStr(1, strBuf, vbNullChar))
+        NullTrim = Strings.Left(strBuf, InStr(1, strBuf & vbNullChar, vbNullChar) - 1)
     End Function
 
 

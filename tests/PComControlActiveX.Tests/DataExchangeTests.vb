@@ -358,14 +358,20 @@ Public Class DataExchangeTests
 
     ''' <summary>
     ''' Box F arms the cancel timer before the call, so it ends the call's wait; box R arms it
-    ''' after the call has returned, so it only sets CancelFlag later.
+    ''' after the call has returned, so it only sets CancelFlag later. An empty time arms nothing,
+    ''' so the call waits out its own timer.
     ''' </summary>
     <Theory, InlineData(2008), InlineData(2005)>
     Public Sub CancelTimerArmedBeforeOrAfterTheCall(ByVal Program As Integer)
         Dim Form As Object = OpenWithPort(Program, "300")
         Try
-            Form.TxtCancelTimer.Text = "100"
+            Form.TxtCancelTimer.Text = ""
             Form.ChkCancelTimer(0).Checked = True
+            FormDriver.Click(Form.ReceiveData)
+            Assert.Equal({"110", "RES TIMEOUT"}, FormDriver.Result(Form))
+            Assert.False(Form.CancelTimer.Enabled)
+
+            Form.TxtCancelTimer.Text = "100"
             FormDriver.Click(Form.ReceiveData)
             Assert.Equal({"20", "CANCELED"}, FormDriver.Result(Form))
 
