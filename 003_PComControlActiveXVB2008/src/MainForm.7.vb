@@ -446,7 +446,7 @@ Partial Friend Class MainForm
         Me.Text = "PComControlActiveX Test Program VB.NET(2008) Ver:" & _
                   FileVersionInfo.GetVersionInfo(Assembly.GetExecutingAssembly.Location).FileMajorPart & "." & _
                   FileVersionInfo.GetVersionInfo(Assembly.GetExecutingAssembly.Location).FileMinorPart & "." & _
-                  FileVersionInfo.GetVersionInfo(Assembly.GetExecutingAssembly.Location).ProductBuildPart & _
+                  FileVersionInfo.GetVersionInfo(Assembly.GetExecutingAssembly.Location).FileBuildPart & _
                   " [ OCX Ver:" & PCCAx1.Version & " ]"
         ' At 15 twips per pixel (96 DPI) this gives a height of 723 pixels and a width of 821
         ' pixels; other DPI settings give other pixel sizes.

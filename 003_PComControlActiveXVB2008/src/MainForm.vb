@@ -54,6 +54,6 @@ Partial Friend Class MainForm
     ''' first zero byte or at the width, whichever comes first.
     ''' </summary>
     Public Declare Function DeviceCapabilitiesName Lib "winspool.drv" Alias "DeviceCapabilitiesA" (ByVal pDevice As String, ByVal pPort As String, ByVal fwCapability As Short, ByVal pOutput(,) As Byte, ByVal pDevMode As IntPtr) As Integer
-    Public Declare Sub MoveMemory Lib "kernel32.dll" Alias "RtlMoveMemory" (ByVal Destination As String, <Out()> ByVal Source As Byte, ByVal Length As Long)
+    Public Declare Sub MoveMemory Lib "kernel32.dll" Alias "RtlMoveMemory" (ByRef Destination As String, ByRef Source As Byte, ByVal Length As Integer)
 
 End Class

@@ -32,7 +32,7 @@ Module basWinAPI
     ''' <summary>
     ''' On success phPrinter receives a printer handle, which is then released with ClosePrinter.
     ''' </summary>
-    Public Declare Function OpenPrinter Lib "winspool.drv" Alias "OpenPrinterA" (ByVal pPrinterName As String, ByRef phPrinter As Integer, ByRef pDefault As IntPtr) As Integer
+    Public Declare Function OpenPrinter Lib "winspool.drv" Alias "OpenPrinterA" (ByVal pPrinterName As String, ByRef phPrinter As Integer, ByVal pDefault As IntPtr) As Integer
     Public Declare Function ClosePrinter Lib "winspool.drv" (ByVal hPrinter As Integer) As Integer
 
     Public Declare Function SHInvokePrinterCommand Lib "Shell32.dll" Alias "SHInvokePrinterCommandA" (ByVal hwnd As Integer, ByVal uAction As Integer, ByRef lpBuf1 As Byte, <MarshalAs(UnmanagedType.LPStr)> ByVal lpBuf2 As String, ByVal fModal As Integer) As Integer
@@ -41,7 +41,7 @@ Module basWinAPI
     ''' pOutput is passed by reference as the first element of the caller's buffer. With
     ''' DC_PAPERNAMES each paper name takes 64 characters, so that buffer must hold every name.
     ''' </summary>
-    Public Declare Function DeviceCapabilities Lib "winspool.drv" Alias "DeviceCapabilitiesA" (ByVal pDevice As String, ByVal pPort As String, ByVal fwCapability As Integer, ByRef pOutput As Short, ByRef pDevMode As IntPtr) As Integer
+    Public Declare Function DeviceCapabilities Lib "winspool.drv" Alias "DeviceCapabilitiesA" (ByVal pDevice As String, ByVal pPort As String, ByVal fwCapability As Integer, ByRef pOutput As Short, ByVal pDevMode As IntPtr) As Integer
 	''' <summary>
 	''' Length bytes are copied from the Source element onward into the Destination element onward.
 	''' Both arrays must hold at least Length bytes from those elements.

@@ -436,7 +436,7 @@ Partial Friend Class MainForm
         Call cboPriSet_SelectedIndexChanged(cboPriSet, New System.EventArgs()) 'プリンタ名表示(ｶﾚﾝﾄプリンタ)
         ' GetVersionInfo is read three times for the major, minor and build parts. The OCX version
         ' comes from the control.
-        Me.Text = "PComControlActiveX Test Program VB.NET(2008) Ver:" & Diagnostics.FileVersionInfo.GetVersionInfo(Reflection.Assembly.GetExecutingAssembly.Location).FileMajorPart & "." & Diagnostics.FileVersionInfo.GetVersionInfo(Reflection.Assembly.GetExecutingAssembly.Location).FileMinorPart & "." & Diagnostics.FileVersionInfo.GetVersionInfo(Reflection.Assembly.GetExecutingAssembly.Location).ProductBuildPart & " [ OCX Ver:" & PCCAx1.Version & " ]"
+        Me.Text = "PComControlActiveX Test Program VB.NET(2008) Ver:" & Diagnostics.FileVersionInfo.GetVersionInfo(Reflection.Assembly.GetExecutingAssembly.Location).FileMajorPart & "." & Diagnostics.FileVersionInfo.GetVersionInfo(Reflection.Assembly.GetExecutingAssembly.Location).FileMinorPart & "." & Diagnostics.FileVersionInfo.GetVersionInfo(Reflection.Assembly.GetExecutingAssembly.Location).FileBuildPart & " [ OCX Ver:" & PCCAx1.Version & " ]"
 
         'VB2008用
         Me.Height = VB6.TwipsToPixelsY(10845)

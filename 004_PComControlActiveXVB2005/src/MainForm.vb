@@ -66,6 +66,6 @@ Partial Friend Class MainForm
              <Out()> ByVal pOutput(,) As Byte, _
              ByVal pDevMode As IntPtr) As Integer
 
-    Declare Sub MoveMemory Lib "kernel32.dll" Alias "RtlMoveMemory" (ByVal Destination As String, <Out()> ByVal Source As Byte, ByVal Length As Long)
+    Declare Sub MoveMemory Lib "kernel32.dll" Alias "RtlMoveMemory" (ByRef Destination As String, ByRef Source As Byte, ByVal Length As Integer)
 	
 End Class
