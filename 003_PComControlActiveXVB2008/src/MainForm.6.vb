@@ -63,8 +63,8 @@ Partial Friend Class MainForm
         PaperList.SelectedIndex = 0
     End Sub
     Private Sub CheckHandshake_CheckStateChanged(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles CheckHandshake.CheckStateChanged
-        ' CheckState 1 is Checked. An indeterminate state (2) turns handshake off.
-        If CheckHandshake.CheckState = 1 Then
+        ' An indeterminate state turns handshake off.
+        If CheckHandshake.CheckState = CheckState.Checked Then
             PCCAx1.AutoHandshake = True
         Else
             PCCAx1.AutoHandshake = False
@@ -78,7 +78,7 @@ Partial Friend Class MainForm
 
         ' The label is read back from the component rather than from the box, so it shows the
         ' value the component actually holds.
-        If ChkBreakControl.CheckState = 1 Then
+        If ChkBreakControl.CheckState = CheckState.Checked Then
             PCCAx1.BreakControl = True
         Else
             PCCAx1.BreakControl = False
@@ -89,7 +89,7 @@ Partial Friend Class MainForm
     Private Sub ChkComBufferClearabbr_CheckStateChanged(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles ChkComBufferClearabbr.CheckStateChanged
         ' Checking the box forces the first clear mode and locks the combo. Unchecking only
         ' unlocks it and keeps the current selection.
-        If ChkComBufferClearabbr.CheckState = 1 Then
+        If ChkComBufferClearabbr.CheckState = CheckState.Checked Then
             CmbComBufferClear.SelectedIndex = 0
             CmbComBufferClear.Enabled = False
         Else
@@ -102,7 +102,7 @@ Partial Friend Class MainForm
         Dim x As Single = VB6.PixelsToTwipsX(eventArgs.X)
         Dim y As Single = VB6.PixelsToTwipsY(eventArgs.Y)
 
-        If ChkDTRLineControl.CheckState = 1 Then
+        If ChkDTRLineControl.CheckState = CheckState.Checked Then
             PCCAx1.DTRLineControl = True
         Else
             PCCAx1.DTRLineControl = False
@@ -115,7 +115,7 @@ Partial Friend Class MainForm
         Dim x As Single = VB6.PixelsToTwipsX(eventArgs.X)
         Dim y As Single = VB6.PixelsToTwipsY(eventArgs.Y)
 
-        If ChkRTSLineControl.CheckState = 1 Then
+        If ChkRTSLineControl.CheckState = CheckState.Checked Then
             PCCAx1.RTSLineControl = True
         Else
             PCCAx1.RTSLineControl = False
@@ -186,7 +186,7 @@ Partial Friend Class MainForm
         Dim Result As Integer
         RetMsgInitialize()
         ComBufferClear.Enabled = False
-        If (ChkComBufferClearabbr.CheckState = 1) Then
+        If (ChkComBufferClearabbr.CheckState = CheckState.Checked) Then
             ' When the abbreviation box is checked, the mode is always 0, matching the combo being
             ' reset to its first entry and disabled.
             Result = PCCAx1.pcxComBufferClear(0)
@@ -201,25 +201,25 @@ Partial Friend Class MainForm
     Private Sub EventMask_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles EventMask.Click
         Dim Mask As Integer
         If chkEventMask(0).Checked = True Then
-            If chEventMaskAll.CheckState = 1 Then
-                ' -1 sets every bit of the 32-bit mask, so all events are enabled, including bits
-                ' that have no box.
-                Mask = -1
+            If chEventMaskAll.CheckState = CheckState.Checked Then
+                ' EVT_PCX_ALL is -1 and sets every bit of the 32-bit mask, so all events are enabled,
+                ' including bits that have no box.
+                Mask = EVT_PCX_ALL
             Else
                 Mask = 0
-                If chEventMask(0).CheckState = 1 Then Mask = Mask + 1
-                If chEventMask(1).CheckState = 1 Then Mask = Mask + 2
-                If chEventMask(2).CheckState = 1 Then Mask = Mask + 4
-                If chEventMask(3).CheckState = 1 Then Mask = Mask + 8
-                If chEventMask(4).CheckState = 1 Then Mask = Mask + 16
-                If chEventMask(5).CheckState = 1 Then Mask = Mask + 32
-                If chEventMask(6).CheckState = 1 Then Mask = Mask + 64
+                If chEventMask(0).CheckState = CheckState.Checked Then Mask = Mask + EVT_PCX_RXCHAR
+                If chEventMask(1).CheckState = CheckState.Checked Then Mask = Mask + EVT_PCX_TXEMPTY
+                If chEventMask(2).CheckState = CheckState.Checked Then Mask = Mask + EVT_PCX_ERR_BUFFER_OVERFLOW
+                If chEventMask(3).CheckState = CheckState.Checked Then Mask = Mask + EVT_PCX_CTS
+                If chEventMask(4).CheckState = CheckState.Checked Then Mask = Mask + EVT_PCX_DSR
+                If chEventMask(5).CheckState = CheckState.Checked Then Mask = Mask + EVT_PCX_RLSD
+                If chEventMask(6).CheckState = CheckState.Checked Then Mask = Mask + EVT_PCX_BREAK
                 ' Bit 128 is skipped: the eighth box adds 256, not 128. Checking boxes 0, 2 and 7
                 ' gives 1 + 4 + 256 = 261, which reads back as "x105".
-                If chEventMask(7).CheckState = 1 Then Mask = Mask + 256
-                If chEventMask(8).CheckState = 1 Then Mask = Mask + 512
-                If chEventMask(9).CheckState = 1 Then Mask = Mask + 1024
-                If chEventMask(10).CheckState = 1 Then Mask = Mask + 2048
+                If chEventMask(7).CheckState = CheckState.Checked Then Mask = Mask + EVT_PCX_RING
+                If chEventMask(8).CheckState = CheckState.Checked Then Mask = Mask + EVT_PCX_ERR_FRAME
+                If chEventMask(9).CheckState = CheckState.Checked Then Mask = Mask + EVT_PCX_ERR_OVERRUN
+                If chEventMask(10).CheckState = CheckState.Checked Then Mask = Mask + EVT_PCX_ERR_PARITY
             End If
             PCCAx1.EventMask = Mask
         ElseIf chkEventMask(1).Checked = True Then
@@ -366,13 +366,13 @@ Partial Friend Class MainForm
             LbResponseTimer_Click(LbResponseTimer, New System.EventArgs())
             ' Option 0 arms the cancel timer before the receive call and option 1 arms it after
             ' the call returns. Both may be checked, which arms it twice.
-            If ChkCancelTimer(0).CheckState = 1 Then
+            If ChkCancelTimer(0).CheckState = CheckState.Checked Then
                 SetCancelTimer()
             End If
             ' The response and retry arguments come straight from the text boxes and must be whole
             ' numbers.
             Result = .pcxReceiveBinaryReport(CInt(rbrReceiveResponse.Text), CInt(rbrRetryCount.Text))
-            If ChkCancelTimer(1).CheckState = 1 Then
+            If ChkCancelTimer(1).CheckState = CheckState.Checked Then
                 SetCancelTimer()
             End If
             ReceiveBinaryReport.Enabled = True
@@ -390,13 +390,13 @@ Partial Friend Class MainForm
             LbACKTimer_Click(LbACKTimer, New System.EventArgs())
             .ResponseTimer = CInt(ResponseTimer.Text)
             LbResponseTimer_Click(LbResponseTimer, New System.EventArgs())
-            If ChkCancelTimer(0).CheckState = 1 Then
+            If ChkCancelTimer(0).CheckState = CheckState.Checked Then
                 SetCancelTimer()
             End If
             ' All three mode arguments are converted from text boxes with CInt, so each needs
             ' integer text.
             Result = .pcxReceiveData(CInt(rdResponseMode.Text), CInt(rdACKResponse.Text), CInt(rdStxEtxBcc.Text))
-            If ChkCancelTimer(1).CheckState = 1 Then
+            If ChkCancelTimer(1).CheckState = CheckState.Checked Then
                 SetCancelTimer()
             End If
             ReceiveData.Enabled = True
@@ -412,11 +412,11 @@ Partial Friend Class MainForm
             ReceiveDataHF.Enabled = False
             .ResponseTimer = CInt(ResponseTimer.Text)
             LbResponseTimer_Click(LbResponseTimer, New System.EventArgs())
-            If ChkCancelTimer(0).CheckState = 1 Then
+            If ChkCancelTimer(0).CheckState = CheckState.Checked Then
                 SetCancelTimer()
             End If
             Result = .pcxReceiveDataHF(CInt(rdhfResponseMode.Text), CInt(rdhfACKJudge.Text))
-            If ChkCancelTimer(1).CheckState = 1 Then
+            If ChkCancelTimer(1).CheckState = CheckState.Checked Then
                 SetCancelTimer()
             End If
             ReceiveDataHF.Enabled = True
@@ -435,13 +435,13 @@ Partial Friend Class MainForm
             ReceiveResponse.Enabled = False
             .ACKTimer = CInt(ACKTimer.Text)
             LbACKTimer_Click(LbACKTimer, New System.EventArgs())
-            If ChkCancelTimer(0).CheckState = 1 Then
+            If ChkCancelTimer(0).CheckState = CheckState.Checked Then
                 SetCancelTimer()
             End If
             ' Unlike the other receive calls, this one sets only the ACK timer, not the response
             ' timer.
             Result = .pcxReceiveResponse(CInt(rrRecMode.Text), CInt(rrTimeOut.Text))
-            If ChkCancelTimer(1).CheckState = 1 Then
+            If ChkCancelTimer(1).CheckState = CheckState.Checked Then
                 SetCancelTimer()
             End If
             ReceiveResponse.Enabled = True

@@ -23,41 +23,41 @@ Partial Friend Class MainForm
             ' The codes are distinct, so the order of the Case branches does not change which one
             ' matches.
             Select Case Val(RetVal.Text)
-                Case 0
+                Case RET_PCX_SUCCESS
                     ' FromOle reads the value as &HBBGGRR, so &HFF is pure red and &HC000 is mid
                     ' green.
                     RetMsg.BackColor = System.Drawing.ColorTranslator.FromOle(&HC000)
                     RetMsg.Text = "OK"
                     RetVal.BackColor = System.Drawing.ColorTranslator.FromOle(&HC000)
-                Case 1
+                Case RET_PCX_EVENT_SUCCESS
                     RetMsg.BackColor = System.Drawing.ColorTranslator.FromOle(&HFFBF00)
                     RetMsg.Text = "OK"
                     RetVal.BackColor = System.Drawing.ColorTranslator.FromOle(&HFFBF00)
-                Case 2
+                Case RET_PCX_ACK
                     RetMsg.BackColor = System.Drawing.ColorTranslator.FromOle(&HC000)
                     RetMsg.Text = "ACK"
                     RetVal.BackColor = System.Drawing.ColorTranslator.FromOle(&HC000)
-                Case 10
+                Case RET_PCX_RESPONSE
                     RetMsg.BackColor = System.Drawing.ColorTranslator.FromOle(&HC000)
                     RetMsg.Text = "RESPONSE"
                     RetVal.BackColor = System.Drawing.ColorTranslator.FromOle(&HC000)
-                Case 30
+                Case RET_PCX_FAILURE
                     RetMsg.BackColor = System.Drawing.ColorTranslator.FromOle(&HC000)
                     RetMsg.Text = "FAILURE"
                     RetVal.BackColor = System.Drawing.ColorTranslator.FromOle(&HC000)
-                Case 3
+                Case RET_PCX_NAK
                     RetMsg.BackColor = System.Drawing.ColorTranslator.FromOle(&HC000)
                     RetMsg.Text = "NAK"
                     RetVal.BackColor = System.Drawing.ColorTranslator.FromOle(&HC000)
-                Case 11
+                Case RET_PCX_READY
                     RetMsg.BackColor = System.Drawing.ColorTranslator.FromOle(&HC000)
                     RetMsg.Text = "READY"
                     RetVal.BackColor = System.Drawing.ColorTranslator.FromOle(&HC000)
-                Case 12
+                Case RET_PCX_BUSY
                     RetMsg.BackColor = System.Drawing.ColorTranslator.FromOle(&HFF80FF)
                     RetMsg.Text = "BUSY"
                     RetVal.BackColor = System.Drawing.ColorTranslator.FromOle(&HFF80FF)
-                Case 20
+                Case RET_PCX_CANCELED
                     RetMsg.BackColor = System.Drawing.ColorTranslator.FromOle(&H80FFFF)
                     RetMsg.Text = "CANCELED"
                     RetVal.BackColor = System.Drawing.ColorTranslator.FromOle(&H80FFFF)
@@ -65,43 +65,43 @@ Partial Friend Class MainForm
                     ' after a CANCELED result.
                     OpCancelFlag.Item(1).Checked = True
                     CancelFlag_Click(CancelFlag, New System.EventArgs())
-                Case 100
+                Case RET_PCX_ERR_PARAM
                     RetMsg.BackColor = System.Drawing.ColorTranslator.FromOle(&HFF)
                     RetMsg.Text = "PARAM ERR"
                     RetVal.BackColor = System.Drawing.ColorTranslator.FromOle(&HFF)
-                Case 101
+                Case RET_PCX_ERR_PORT
                     RetMsg.BackColor = System.Drawing.ColorTranslator.FromOle(&HFF)
                     RetMsg.Text = "PORT ERR"
                     RetVal.BackColor = System.Drawing.ColorTranslator.FromOle(&HFF)
-                Case 110
+                Case RET_PCX_ERR_RES_TIMEOUT
                     RetMsg.BackColor = System.Drawing.ColorTranslator.FromOle(&HFF)
                     RetMsg.Text = "RES TIMEOUT"
                     RetVal.BackColor = System.Drawing.ColorTranslator.FromOle(&HFF)
-                Case 111
+                Case RET_PCX_ERR_CTS_TIMEOUT
                     RetMsg.BackColor = System.Drawing.ColorTranslator.FromOle(&HFF)
                     RetMsg.Text = "CTS TIMEOUT"
                     RetVal.BackColor = System.Drawing.ColorTranslator.FromOle(&HFF)
-                Case 112
+                Case RET_PCX_ERR_DSR_TIMEOUT
                     RetMsg.BackColor = System.Drawing.ColorTranslator.FromOle(&HFF)
                     RetMsg.Text = "DSR ERR"
                     RetVal.BackColor = System.Drawing.ColorTranslator.FromOle(&HFF)
-                Case 113
+                Case RET_PCX_ERR_BUSY_TIMEOUT
                     RetMsg.BackColor = System.Drawing.ColorTranslator.FromOle(&HFF)
                     RetMsg.Text = "BUSY STATUS TIMEOUT ERR"
                     RetVal.BackColor = System.Drawing.ColorTranslator.FromOle(&HFF)
-                Case 120
+                Case RET_PCX_ERR_BCC_RETRY
                     RetMsg.BackColor = System.Drawing.ColorTranslator.FromOle(&HFF)
                     RetMsg.Text = "BCC ERR"
                     RetVal.BackColor = System.Drawing.ColorTranslator.FromOle(&HFF)
-                Case 200
+                Case RET_PCX_ERR_COMM_WRITE
                     RetMsg.BackColor = System.Drawing.ColorTranslator.FromOle(&HFF)
                     RetMsg.Text = "COMM WRITE ERR"
                     RetVal.BackColor = System.Drawing.ColorTranslator.FromOle(&HFF)
-                Case 201
+                Case RET_PCX_ERR_COMM_READ
                     RetMsg.BackColor = System.Drawing.ColorTranslator.FromOle(&HFF)
                     RetMsg.Text = "COMM READ ERR"
                     RetVal.BackColor = System.Drawing.ColorTranslator.FromOle(&HFF)
-                Case 140
+                Case RET_PCX_ERR_BUSY
                     RetMsg.BackColor = System.Drawing.ColorTranslator.FromOle(&HFF)
                     RetMsg.Text = "非同期処理実行中！"
                     RetVal.BackColor = System.Drawing.ColorTranslator.FromOle(&HFF)

@@ -380,9 +380,9 @@ Partial Friend Class MainForm
         If chkEventMask.Item(0).Checked = True Then
             'Set all event mask bits
             If Me.chEventMaskAll.CheckState = System.Windows.Forms.CheckState.Checked Then
-                ' As an Integer literal this is -1, with all 32 bits set, so every event is
-                ' enabled, including bits that have no checkbox.
-                EventMask = &HFFFFFFFF
+                ' EVT_PCX_ALL is -1, with all 32 bits set, so every event is enabled, including
+                ' bits that have no checkbox.
+                EventMask = EVT_PCX_ALL
             Else
                 ' Each box adds its own distinct power of two, so the sum equals a bitwise OR. For
                 ' example, boxes 0, 3 and 7 give 1 + 8 + 256 = 265, which reads back as "x109".
@@ -390,48 +390,48 @@ Partial Friend Class MainForm
 
                 'set each event bit based on current setting
                 If chEventMask.Item(0).CheckState = System.Windows.Forms.CheckState.Checked Then
-                    EventMask = EventMask + 1  'EV_RXCHAR
+                    EventMask = EventMask + EVT_PCX_RXCHAR
                 End If
                 '
                 If chEventMask.Item(1).CheckState = System.Windows.Forms.CheckState.Checked Then
-                    EventMask = EventMask + 2 'EV_RXFLAG
+                    EventMask = EventMask + EVT_PCX_TXEMPTY
                 End If
                 '
                 If chEventMask.Item(2).CheckState = System.Windows.Forms.CheckState.Checked Then
-                    EventMask = EventMask + 4 'EV_TXEMPTY
+                    EventMask = EventMask + EVT_PCX_ERR_BUFFER_OVERFLOW
                 End If
                 '
                 If chEventMask.Item(3).CheckState = System.Windows.Forms.CheckState.Checked Then
-                    EventMask = EventMask + 8 'EV_CTS
+                    EventMask = EventMask + EVT_PCX_CTS
                 End If
                 '
                 If chEventMask.Item(4).CheckState = System.Windows.Forms.CheckState.Checked Then
-                    EventMask = EventMask + 16 'EV_DSR
+                    EventMask = EventMask + EVT_PCX_DSR
                 End If
                 '
                 If chEventMask.Item(5).CheckState = System.Windows.Forms.CheckState.Checked Then
-                    EventMask = EventMask + 32 'EV_RLSD
+                    EventMask = EventMask + EVT_PCX_RLSD
                 End If
                 '
                 If chEventMask.Item(6).CheckState = System.Windows.Forms.CheckState.Checked Then
-                    EventMask = EventMask + 64 'EV_BREAK
+                    EventMask = EventMask + EVT_PCX_BREAK
                 End If
                 '
                 If chEventMask.Item(7).CheckState = System.Windows.Forms.CheckState.Checked Then
                     ' No box adds 128, so that bit is set only by the all-events option.
-                    EventMask = EventMask + 256 'EV_ERR
+                    EventMask = EventMask + EVT_PCX_RING
                 End If
                 '
                 If chEventMask.Item(8).CheckState = System.Windows.Forms.CheckState.Checked Then
-                    EventMask = EventMask + 512 'EV_RING
+                    EventMask = EventMask + EVT_PCX_ERR_FRAME
                 End If
                 '
                 If chEventMask.Item(9).CheckState = System.Windows.Forms.CheckState.Checked Then
-                    EventMask = EventMask + 1024 'EV_PERR
+                    EventMask = EventMask + EVT_PCX_ERR_OVERRUN
                 End If
                 '
                 If chEventMask.Item(10).CheckState = System.Windows.Forms.CheckState.Checked Then
-                    EventMask = EventMask + 2048 'EV_RXBUF
+                    EventMask = EventMask + EVT_PCX_ERR_PARITY
                 End If
             End If
 

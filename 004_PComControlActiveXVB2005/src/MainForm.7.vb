@@ -194,7 +194,7 @@ Partial Friend Class MainForm
         ' matches no case and nothing is shown.
         Select Case eventMask
             'OnpcxCommEvent EVT_PCX_RXCHAR
-            Case 1
+            Case EVT_PCX_RXCHAR
                 ' The checked option decides how received data is handled. If none is checked, the
                 ' event is ignored.
                 If OpEVT_RXCHAR_Return(0).Checked Then  'EVT_PCX_RXCHAR
@@ -223,38 +223,38 @@ Partial Friend Class MainForm
 
                 End If
             'OnpcxCommEvent EVT_PCX_TXEMPTY
-            Case 2
+            Case EVT_PCX_TXEMPTY
                 MsgBox("EVT_PCX_TXEMPTY", MsgBoxStyle.OKOnly, "pcxCommEvent")
             'OnpcxCommEvent EVT_PCX_ERR_BUFFER_OVERFLOW
-            Case 4
+            Case EVT_PCX_ERR_BUFFER_OVERFLOW
                 MsgBox("EVT_PCX_ERR_BUFFER_OVERFLOW", MsgBoxStyle.OKOnly, "pcxCommEvent")
             'OnpcxCommEvent EVT_PCX_CTS
-            Case 8
+            Case EVT_PCX_CTS
                 MsgBox("EVT_PCX_CTS", MsgBoxStyle.OKOnly, "pcxCommEvent")
             'OnpcxCommEvent EVT_PCX_DSR
-            Case 16
+            Case EVT_PCX_DSR
                 'When EVT_PCX_DSR is return , PCCAx Control call Close Method.
                 ClosePort_Click(Me.ClosePort, New System.EventArgs())
                 MsgBox("EVT_PCX_DSR with pcxClosePort Execute", MsgBoxStyle.OKOnly, "pcxCommEvent")
             'OnpcxCommEvent EVT_PCX_RLSD
-            Case 32
+            Case EVT_PCX_RLSD
                 MsgBox("EVT_PCX_RLSD", MsgBoxStyle.OKOnly, "pcxCommEvent")
             'OnpcxCommEvent EVT_PCX_BREAK
-            Case 64
+            Case EVT_PCX_BREAK
                 'When EVT_PCX_Break is return , PCCAx Control call Close Method.
                 ClosePort_Click(Me.ClosePort, New System.EventArgs())
                 MsgBox("EVT_PCX_BREAK with pcxClosePort Execute", MsgBoxStyle.OKOnly, "pcxCommEvent")
             'OnpcxCommEvent EVT_PCX_RING
-            Case 256
+            Case EVT_PCX_RING
                 MsgBox("EVT_PCX_RING", MsgBoxStyle.OKOnly, "pcxCommEvent")
             'OnpcxCommEvent EVT_PCX_ERR_FRAME
-            Case 512
+            Case EVT_PCX_ERR_FRAME
                 MsgBox("EVT_PCX_ERR_FRAME", MsgBoxStyle.OKOnly, "pcxCommEvent")
             'OnpcxCommEvent EVT_PCX_ERR_OVERRUN
-            Case 1024
+            Case EVT_PCX_ERR_OVERRUN
                 MsgBox("EVT_PCX_ERR_OVERRUN", MsgBoxStyle.OKOnly, "pcxCommEvent")
             'OnpcxCommEvent EVT_PCX_ERR_PARITY
-            Case 2048
+            Case EVT_PCX_ERR_PARITY
                 MsgBox("EVT_PCX_ERR_PARITY", MsgBoxStyle.OKOnly, "pcxCommEvent")
         End Select
     End Sub
