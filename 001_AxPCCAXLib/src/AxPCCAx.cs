@@ -1267,7 +1267,7 @@ namespace AxPCCAXLib
                 // that the control's calls reach the multicaster's methods.
                 this.cookie = new ConnectionPointCookie(this.ocx, this.eventMulticaster, typeof(PCCAXLib._DPCCAxEvents));
             }
-            catch (System.Exception ex)
+            catch (System.Exception)
             {
             }
         }
@@ -1283,7 +1283,7 @@ namespace AxPCCAXLib
             {
                 this.cookie.Disconnect();
             }
-            catch (System.Exception ex)
+            catch (System.Exception)
             {
             }
         }
@@ -1300,7 +1300,7 @@ namespace AxPCCAXLib
             {
                 this.ocx = ((PCCAXLib._DPCCAx)(this.GetOcx()));
             }
-            catch (System.Exception ex)
+            catch (System.Exception)
             {
             }
         }
