@@ -71,11 +71,6 @@ Partial Friend Class MainForm
         End If
     End Sub
     Private Sub ChkBreakControl_MouseUp(ByVal eventSender As System.Object, ByVal eventArgs As System.Windows.Forms.MouseEventArgs) Handles ChkBreakControl.MouseUp
-        Dim Button As Short = eventArgs.Button \ &H100000
-        Dim Shift As Short = System.Windows.Forms.Control.ModifierKeys \ &H10000
-        Dim x As Single = VB6.PixelsToTwipsX(eventArgs.X)
-        Dim y As Single = VB6.PixelsToTwipsY(eventArgs.Y)
-
         ' The label is read back from the component rather than from the box, so it shows the
         ' value the component actually holds.
         If ChkBreakControl.CheckState = CheckState.Checked Then
@@ -97,11 +92,6 @@ Partial Friend Class MainForm
         End If
     End Sub
     Private Sub ChkDTRLineControl_MouseUp(ByVal eventSender As System.Object, ByVal eventArgs As System.Windows.Forms.MouseEventArgs) Handles ChkDTRLineControl.MouseUp
-        Dim Button As Short = eventArgs.Button \ &H100000
-        Dim Shift As Short = System.Windows.Forms.Control.ModifierKeys \ &H10000
-        Dim x As Single = VB6.PixelsToTwipsX(eventArgs.X)
-        Dim y As Single = VB6.PixelsToTwipsY(eventArgs.Y)
-
         If ChkDTRLineControl.CheckState = CheckState.Checked Then
             PCCAx1.DTRLineControl = True
         Else
@@ -110,11 +100,6 @@ Partial Friend Class MainForm
         LbDTRLineControl.Text = PCCAx1.DTRLineControl
     End Sub
     Private Sub ChkRTSLineControl_MouseUp(ByVal eventSender As System.Object, ByVal eventArgs As System.Windows.Forms.MouseEventArgs) Handles ChkRTSLineControl.MouseUp
-        Dim Button As Short = eventArgs.Button \ &H100000
-        Dim Shift As Short = System.Windows.Forms.Control.ModifierKeys \ &H10000
-        Dim x As Single = VB6.PixelsToTwipsX(eventArgs.X)
-        Dim y As Single = VB6.PixelsToTwipsY(eventArgs.Y)
-
         If ChkRTSLineControl.CheckState = CheckState.Checked Then
             PCCAx1.RTSLineControl = True
         Else
@@ -231,13 +216,10 @@ Partial Friend Class MainForm
         End If
     End Sub
     Private Sub MainForm_Closing(ByVal eventSender As System.Object, ByVal eventArgs As System.ComponentModel.CancelEventArgs) Handles Me.Closing
-        ' Cancel is captured and restored unchanged, so closing is never blocked. The port is
-        ' closed only if the component reports it as claimed.
-        Dim Cancel As Boolean = eventArgs.Cancel
+        ' The port is closed only if the component reports it as claimed.
         If PCCAx1.Claimed = True Then
             DisplayResult(PCCAx1.pcxClosePort(), ClosePort.Text)
         End If
-        eventArgs.Cancel = Cancel
     End Sub
     Private Sub LbCancelFlag_Change() Handles LbCancelFlag.TextChanged
         With LbCancelFlag

@@ -117,8 +117,7 @@ Partial Friend Class MainForm
 	Public Sub DisplayResult(ByVal ret As Short, Optional ByRef MethodName As String = "")
 		'DisplayResult
 		If MethodName <> "" Then
-            Dim MethodNameStr As String = " """ & MethodName & """"
-            LbRetValue.Text = "ReturnValue:" & MethodNameStr
+            LbRetValue.Text = "ReturnValue: """ & MethodName & """"
         Else
             LbRetValue.Text = "ReturnValue:"
 		End If

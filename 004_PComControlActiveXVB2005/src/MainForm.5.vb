@@ -93,7 +93,6 @@ Partial Friend Class MainForm
         Dim PamterPrinter As String
         Dim CompPrinter As String
         Dim PrInstPrinter As String
-        Dim DefPrinter As New VB6.FixedLengthString(64)
 
         PamterPrinter = cboPriSet.Text
 
@@ -140,11 +139,6 @@ Partial Friend Class MainForm
 
 	'
     Private Sub ChkBreakControl_MouseUp(ByVal eventSender As System.Object, ByVal eventArgs As System.Windows.Forms.MouseEventArgs) Handles ChkBreakControl.MouseUp
-        Dim Button As Short = eventArgs.Button \ &H100000
-        Dim Shift As Short = System.Windows.Forms.Control.ModifierKeys \ &H10000
-        Dim X As Single = CSng(VB6.PixelsToTwipsX(eventArgs.X))
-        Dim Y As Single = CSng(VB6.PixelsToTwipsY(eventArgs.Y))
-
         ' By MouseUp the click has already toggled the box, so CheckState is the new state. A
         ' keyboard toggle raises no MouseUp and does not reach this code.
         If Me.ChkBreakControl.CheckState = System.Windows.Forms.CheckState.Checked Then
@@ -175,12 +169,6 @@ Partial Friend Class MainForm
 
 	'
     Private Sub ChkDTRLineControl_MouseUp(ByVal eventSender As System.Object, ByVal eventArgs As System.Windows.Forms.MouseEventArgs) Handles ChkDTRLineControl.MouseUp
-
-        Dim Button As Short = eventArgs.Button \ &H100000
-        Dim Shift As Short = System.Windows.Forms.Control.ModifierKeys \ &H10000
-        Dim X As Single = CSng(VB6.PixelsToTwipsX(eventArgs.X))
-        Dim Y As Single = CSng(VB6.PixelsToTwipsY(eventArgs.Y))
-
         If Me.ChkDTRLineControl.CheckState = System.Windows.Forms.CheckState.Checked Then
             '
             'DTR line control setting
@@ -199,11 +187,6 @@ Partial Friend Class MainForm
 
 	'
     Private Sub ChkRTSLineControl_MouseUp(ByVal eventSender As System.Object, ByVal eventArgs As System.Windows.Forms.MouseEventArgs) Handles ChkRTSLineControl.MouseUp
-        Dim Button As Short = eventArgs.Button \ &H100000
-        Dim Shift As Short = System.Windows.Forms.Control.ModifierKeys \ &H10000
-        Dim X As Single = CSng(VB6.PixelsToTwipsX(eventArgs.X))
-        Dim Y As Single = CSng(VB6.PixelsToTwipsY(eventArgs.Y))
-
         If Me.ChkRTSLineControl.CheckState = System.Windows.Forms.CheckState.Checked Then
             '
             'RTS line control setting
@@ -370,7 +353,6 @@ Partial Friend Class MainForm
 
 	'
     Private Sub EventMask_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles EventMask.Click
-        Dim index As Short
         ' Option 0 builds and writes a mask, 1 reads it and 2 writes zero.
         Dim EventMask As Integer
 
@@ -450,9 +432,6 @@ Partial Friend Class MainForm
 
 	'
     Private Sub MainForm_Closing(ByVal eventSender As System.Object, ByVal eventArgs As System.ComponentModel.CancelEventArgs) Handles Me.Closing
-        ' Cancel is copied out and written back unchanged. The form therefore still closes even if
-        ' the close call below reports an error.
-        Dim Cancel As Short = eventArgs.Cancel
         Dim lRet As Integer
 
         'if the Port is claimed, then close it at the form close
@@ -463,9 +442,6 @@ Partial Friend Class MainForm
             'display the command result
             DisplayResult(lRet, ClosePort.Text)
         End If
-
-        '
-        eventArgs.Cancel = Cancel
     End Sub
 
 	'

@@ -6,21 +6,18 @@ Partial Friend Class MainForm
 
 	'function implementation
 	Private Sub OpComSet_CheckedChanged(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles OpComSet.CheckedChanged
-        Dim SelectItemIndex, MaxSelectItemCnt As Short
-        Dim ActivePcc As AxPCCAXLib.AxPCCAx
+        Dim SelectItemIndex As Short
 
         ' Option Strict is Off, so Checked is read late-bound from the sender. CheckedChanged
         ' fires for the button being cleared as well as the one being set; acting only when
         ' Checked is True runs each Set or Get once per click.
-        Dim Checked As Boolean = eventSender.Checked
-        If Checked Then
+        If eventSender.Checked Then
             ' The array index picks the action: 0 copies the screen into the control, 1 reads the
             ' control back into the screen.
             Dim index As Short = OpComSet.GetIndex(eventSender)
-            ActivePcc = PCCAx1
             Select Case index
                 Case 0  ''Set Method
-                    With ActivePcc
+                    With PCCAx1
                         'Port No
                         .PortNo = CmbPortNo.Text
                         'Baud Rate
@@ -51,7 +48,7 @@ Partial Friend Class MainForm
                         Label(1).ForeColor = System.Drawing.ColorTranslator.FromOle(ColorCode)
                     End With
                 Case 1  ''Get Method
-                    With ActivePcc
+                    With PCCAx1
                         'Port No
                         For SelectItemIndex = 0 To CmbPortNo.Items.Count - 1
                             ' Val reads only the leading number of the item text, so trailing text
@@ -122,8 +119,6 @@ Partial Friend Class MainForm
                         Label(1).ForeColor = System.Drawing.ColorTranslator.FromOle(ColorCode)
                     End With
             End Select
-            ' Drops the local reference; PCCAx1 still holds the control.
-            ActivePcc = Nothing
         End If
     End Sub
 
@@ -136,8 +131,7 @@ Partial Friend Class MainForm
         If MethodName <> "" Then
             ' A MethodName of OpenPort gives the label ReturnValue: "OpenPort". An empty name
             ' shows the bare prefix.
-            Dim PortNoName As String = " """ & MethodName & """"
-            LbRetValue.Text = "ReturnValue:" & PortNoName
+            LbRetValue.Text = "ReturnValue: """ & MethodName & """"
         Else
             LbRetValue.Text = "ReturnValue:"
         End If
@@ -182,17 +176,13 @@ Partial Friend Class MainForm
     '
     '///////////////////////////////////////////////////////////////////////////////////
     Private Sub PCCAx1_pcxCommEvent(ByVal sender As System.Object, ByVal e As AxPCCAXLib._DPCCAxEvents_pcxCommEventEvent) Handles PCCAx1.pcxCommEvent
-        Dim eventMask As Integer
-
         ' The Event tab is shown first; a received-data action below then moves to the tab holding
         ' its result.
         MainSSTab.SelectedIndex = 4 'EventTab
 
-        eventMask = e.lEvent
-
         ' Each case matches one exact bit value. A mask with more than one bit set, such as 3,
         ' matches no case and nothing is shown.
-        Select Case eventMask
+        Select Case e.lEvent
             'OnpcxCommEvent EVT_PCX_RXCHAR
             Case EVT_PCX_RXCHAR
                 ' The checked option decides how received data is handled. If none is checked, the

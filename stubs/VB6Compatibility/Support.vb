@@ -14,14 +14,6 @@ Public Module Support
         End Using
     End Function
 
-    Public Function PixelsToTwipsX(ByVal X As Double) As Double
-        Return X * TwipsPerPixelX()
-    End Function
-
-    Public Function PixelsToTwipsY(ByVal Y As Double) As Double
-        Return Y * TwipsPerPixelY()
-    End Function
-
     Public Function TwipsToPixelsX(ByVal X As Double) As Double
         Return X / TwipsPerPixelX()
     End Function
@@ -34,14 +26,3 @@ Public Module Support
         Return LB.GetItemText(LB.Items(Index))
     End Function
 End Module
-
-''' <summary>
-''' A string of a fixed length, padded with spaces.
-''' </summary>
-Public Class FixedLengthString
-    Public Value As String
-
-    Public Sub New(ByVal MaxChars As Integer)
-        Value = New String(" "c, MaxChars)
-    End Sub
-End Class
