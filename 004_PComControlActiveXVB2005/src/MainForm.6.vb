@@ -111,7 +111,7 @@ Partial Friend Class MainForm
         PCCAx1.CancelFlag = True
     End Sub
     Private Sub SendBinaryCommand_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles SendBinaryCommand.Click
-        Dim RetVal As Integer
+        Dim lRet As Integer
         Call RetMsgInitialize()
         With PCCAx1
             ' The button stays disabled for the whole call so a second click cannot start another
@@ -129,17 +129,17 @@ Partial Friend Class MainForm
             If ChkCancelTimer(0).CheckState = CheckState.Checked Then
                 Call SetCancelTimer()
             End If
-            RetVal = .pcxSendBinaryCommand(sbcRetryCount.Text)
+            lRet = .pcxSendBinaryCommand(sbcRetryCount.Text)
             If ChkCancelTimer(1).CheckState = CheckState.Checked Then
                 Call SetCancelTimer()
             End If
             SendBinaryCommand.Enabled = True
         End With
         ' The result is shown only after the button has been re-enabled.
-        Call DisplayResult(RetVal, SendBinaryCommand.Text)
+        Call DisplayResult(lRet, SendBinaryCommand.Text)
     End Sub
     Private Sub SendBinaryCommandRR_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles SendBinaryCommandRR.Click
-        Dim RetVal As Integer
+        Dim lRet As Integer
         Call RetMsgInitialize()
         With PCCAx1
             SendBinaryCommandRR.Enabled = False
@@ -151,7 +151,7 @@ Partial Friend Class MainForm
             If ChkCancelTimer(0).CheckState = CheckState.Checked Then
                 Call SetCancelTimer()
             End If
-            RetVal = .pcxSendBinaryCommandRR(sbcrrReceiveResponse.Text, sbcrrRetryCount.Text)
+            lRet = .pcxSendBinaryCommandRR(sbcrrReceiveResponse.Text, sbcrrRetryCount.Text)
             If ChkCancelTimer(1).CheckState = CheckState.Checked Then
                 Call SetCancelTimer()
             End If
@@ -161,10 +161,10 @@ Partial Friend Class MainForm
             TxtReceiveData.Text = .ReceiveData
             TxtReceiveDataLen.Text = .ReceiveDataLen
         End With
-        Call DisplayResult(RetVal, SendBinaryCommandRR.Text)
+        Call DisplayResult(lRet, SendBinaryCommandRR.Text)
     End Sub
     Private Sub SendBinaryData_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles SendBinaryData.Click
-        Dim RetVal As Integer
+        Dim lRet As Integer
         Call RetMsgInitialize()
         With PCCAx1
             ' Unlike the other sends, no ACK or response timer is pushed here, so the control
@@ -174,16 +174,16 @@ Partial Friend Class MainForm
             If ChkCancelTimer(0).CheckState = CheckState.Checked Then
                 Call SetCancelTimer()
             End If
-            RetVal = .pcxSendBinaryData()
+            lRet = .pcxSendBinaryData()
             If ChkCancelTimer(1).CheckState = CheckState.Checked Then
                 Call SetCancelTimer()
             End If
             SendBinaryData.Enabled = True
         End With
-        Call DisplayResult(RetVal, SendBinaryData.Text)
+        Call DisplayResult(lRet, SendBinaryData.Text)
     End Sub
     Private Sub SendCommand_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles SendCommand.Click
-        Dim RetVal As Integer
+        Dim lRet As Integer
         Call RetMsgInitialize()
         With PCCAx1
             SendCommand.Enabled = False
@@ -193,7 +193,7 @@ Partial Friend Class MainForm
             If ChkCancelTimer(0).CheckState = CheckState.Checked Then
                 Call SetCancelTimer()
             End If
-            RetVal = .pcxSendCommand()
+            lRet = .pcxSendCommand()
             If ChkCancelTimer(1).CheckState = CheckState.Checked Then
                 Call SetCancelTimer()
             End If
@@ -204,10 +204,10 @@ Partial Friend Class MainForm
                 Call ReceiveResponse_Click(ReceiveResponse, New System.EventArgs())
             End If
         End With
-        Call DisplayResult(RetVal, SendCommand.Text)
+        Call DisplayResult(lRet, SendCommand.Text)
     End Sub
     Private Sub SendCommandRR_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles SendCommandRR.Click
-        Dim RetVal As Integer
+        Dim lRet As Integer
         Call RetMsgInitialize()
         With PCCAx1
             SendCommandRR.Enabled = False
@@ -219,7 +219,7 @@ Partial Friend Class MainForm
             End If
             ' The poll fields below are read from the control only after the call returns, so they
             ' reflect this call.
-            RetVal = .pcxSendCommandRR(scrrRecMode.Text, scrrBusyTimeOut.Text)
+            lRet = .pcxSendCommandRR(scrrRecMode.Text, scrrBusyTimeOut.Text)
             If ChkCancelTimer(1).CheckState = CheckState.Checked Then
                 Call SetCancelTimer()
             End If
@@ -229,10 +229,10 @@ Partial Friend Class MainForm
             TxtERR.Text = .PollCmdErr
             TxtResDATA.Text = .PollCmdResData
         End With
-        Call DisplayResult(RetVal, SendCommandRR.Text)
+        Call DisplayResult(lRet, SendCommandRR.Text)
     End Sub
     Private Sub SendData_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles SendData.Click
-        Dim RetVal As Integer
+        Dim lRet As Integer
         Call RetMsgInitialize()
         With PCCAx1
             SendData.Enabled = False
@@ -242,16 +242,16 @@ Partial Friend Class MainForm
             If ChkCancelTimer(0).CheckState = CheckState.Checked Then
                 Call SetCancelTimer()
             End If
-            RetVal = .pcxSendData(sdACKCheck.Text, sdRetryCount.Text, sdStxEtxBcc.Text)
+            lRet = .pcxSendData(sdACKCheck.Text, sdRetryCount.Text, sdStxEtxBcc.Text)
             If ChkCancelTimer(1).CheckState = CheckState.Checked Then
                 Call SetCancelTimer()
             End If
             SendData.Enabled = True
         End With
-        Call DisplayResult(RetVal, SendData.Text)
+        Call DisplayResult(lRet, SendData.Text)
     End Sub
     Private Sub SendDataHFRR_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles SendDataHFRR.Click
-        Dim RetVal As Integer
+        Dim lRet As Integer
         Call RetMsgInitialize()
         With PCCAx1
             ' Its results fill the same rdhf fields that ReceiveDataHF uses.
@@ -265,7 +265,7 @@ Partial Friend Class MainForm
                 Call SetCancelTimer()
             End If
             ' Both arguments are literals, and none of the rdhf text boxes are read for this call.
-            RetVal = .pcxSendDataHFRR(0, 1)
+            lRet = .pcxSendDataHFRR(0, 1)
             If ChkCancelTimer(1).CheckState = CheckState.Checked Then
                 Call SetCancelTimer()
             End If
@@ -276,7 +276,7 @@ Partial Friend Class MainForm
             rdhfResData.Text = .HFReceiveData
             rdhfResDataLen.Text = .HFReceiveDataLen
         End With
-        Call DisplayResult(RetVal, SendDataHFRR.Text)
+        Call DisplayResult(lRet, SendDataHFRR.Text)
     End Sub
     Private Sub SendDataRead_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles SendDataRead.Click
         SendDataRead.Enabled = False
@@ -287,7 +287,7 @@ Partial Friend Class MainForm
 
     End Sub
     Private Sub SendDataRR_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles SendDataRR.Click
-        Dim RetVal As Integer
+        Dim lRet As Integer
         Call RetMsgInitialize()
         With PCCAx1
             SendDataRR.Enabled = False
@@ -299,7 +299,7 @@ Partial Friend Class MainForm
             If ChkCancelTimer(0).CheckState = CheckState.Checked Then
                 Call SetCancelTimer()
             End If
-            RetVal = .pcxSendDataBCCRR(sdrrResponseMode.Text, sdrrRetryCount.Text)
+            lRet = .pcxSendDataBCCRR(sdrrResponseMode.Text, sdrrRetryCount.Text)
             If ChkCancelTimer(1).CheckState = CheckState.Checked Then
                 Call SetCancelTimer()
             End If
@@ -307,7 +307,7 @@ Partial Friend Class MainForm
             TxtReceiveData.Text = .ReceiveData
             TxtReceiveDataLen.Text = .ReceiveDataLen
         End With
-        Call DisplayResult(RetVal, SendDataRR.Text)
+        Call DisplayResult(lRet, SendDataRR.Text)
     End Sub
     Private Sub SendDataSet_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles SendDataSet.Click
         SendDataSet.Enabled = False
@@ -420,18 +420,18 @@ Partial Friend Class MainForm
         ' The net effect is that the combo shows the system default printer. If the fixed name is
         ' the default, it is kept. Otherwise, including when no printer by that name is installed,
         ' a fresh PrintDocument is created, and it starts on the default printer.
-        Dim objSample As New PrintDocument
-        Dim g_PrinterName As String
-        g_PrinterName = "ABCD Printer"
-        objSample.PrinterSettings.PrinterName = g_PrinterName
-        cboPriSet.Text = objSample.PrinterSettings.PrinterName
+        Dim PrinterDoc As New PrintDocument
+        Dim FixedPrinterName As String
+        FixedPrinterName = "ABCD Printer"
+        PrinterDoc.PrinterSettings.PrinterName = FixedPrinterName
+        cboPriSet.Text = PrinterDoc.PrinterSettings.PrinterName
 
         'プリンタをデフォルトプリンタにする
-        If objSample.PrinterSettings.IsDefaultPrinter Then
-            cboPriSet.Text = objSample.PrinterSettings.PrinterName
+        If PrinterDoc.PrinterSettings.IsDefaultPrinter Then
+            cboPriSet.Text = PrinterDoc.PrinterSettings.PrinterName
         Else
-            objSample = New PrintDocument
-            cboPriSet.Text = objSample.PrinterSettings.PrinterName
+            PrinterDoc = New PrintDocument
+            cboPriSet.Text = PrinterDoc.PrinterSettings.PrinterName
         End If
         Call cboPriSet_SelectedIndexChanged(cboPriSet, New System.EventArgs()) 'プリンタ名表示(ｶﾚﾝﾄプリンタ)
         ' GetVersionInfo is read three times for the major, minor and build parts. The OCX version

@@ -252,8 +252,4 @@ Partial Friend Class MainForm
     Private Sub _Frame_1_Enter(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles _Frame_1.Enter
 
     End Sub
-
-#Region "Auto-generated fields"
-
-#End Region
 End Class
